@@ -49,7 +49,7 @@ Public Class Blokkade
             tekst &= "vrijgegeven."
         End If
         ' Both branches reach this point, so lock.inf is rewritten on every confirm.
-        Dim sw As New IO.StreamWriter(deel.evenementenmap & "\lock.inf")
+        Dim sw As New IO.StreamWriter(deel.evenementenmap & "/lock.inf")
         sw.WriteLine(Str(deel.geblokkeerd))
         sw.Close()
         MsgBox(tekst)

@@ -72,7 +72,7 @@ Public Class CompetitieMenu
         End If
         reader.Close()
 
-        PictureBox1.ImageLocation = deel.datapad & "\" & "logo.jpg"
+        PictureBox1.ImageLocation = deel.datapad & "/" & "logo.jpg"
         Label3.Text = "2.4.1UH"
         Me.Text = "Petanque Manager. Versie " & Label3.Text & "            HOOFDMENU"
         'registracieinfo ophalen
@@ -113,13 +113,13 @@ Public Class CompetitieMenu
         Dim i As Integer
 
 
-        If Not My.Computer.FileSystem.FileExists(deel.datapad & "\" & kopertxt) Then
+        If Not My.Computer.FileSystem.FileExists(deel.datapad & "/" & kopertxt) Then
             deel.illegaal = True
             kopernaam = "illegaal"
             codetekst = "446520426F6B6B6573636869657465727320426F786D656572"
         Else
             Dim reader As IO.StreamReader
-            reader = IO.File.OpenText(deel.datapad & "\" & kopertxt)
+            reader = IO.File.OpenText(deel.datapad & "/" & kopertxt)
             kopernaam = reader.ReadLine()
             codetekst = reader.ReadLine()
             ' The second line of koper.txt is overwritten; only the third line is used as the

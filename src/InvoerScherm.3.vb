@@ -148,7 +148,7 @@ Partial Public Class InvoerScherm
             ' The file lines must be read in the order they were saved: description, name, game,
             ' mixing, ComboBox4, number of matches, ComboboxAfwijk, ComboBox2. An empty selection
             ' reads nothing.
-            Dim myFile As StreamReader = File.OpenText(datapad & "\" & ComboBox3.Text)
+            Dim myFile As StreamReader = File.OpenText(datapad & "/" & ComboBox3.Text)
             TextBox1.Text = myFile.ReadLine    ' omschrijving
             ComboBoxNaam.Text = myFile.ReadLine
             ComboBoxSpel.Text = myFile.ReadLine

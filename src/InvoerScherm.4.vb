@@ -15,11 +15,11 @@ Partial Public Class InvoerScherm
 
         Dim MyFileError1 As String = Nothing
         Dim myline1 As String
-        ' The trailing backslash lets each file name be appended directly. evenementenmap is kept
+        ' The trailing slash lets each file name be appended directly. evenementenmap is kept
         ' without one, and it is set before the file check, so it already points at the picked
         ' folder even when loading stops.
-        Dim wedstrijdfolder As String = (deel.evenementenpad & "\" & ComboBox1.Text & "\")
-        deel.evenementenmap = (deel.evenementenpad & "\" & ComboBox1.Text)
+        Dim wedstrijdfolder As String = (deel.evenementenpad & "/" & ComboBox1.Text & "/")
+        deel.evenementenmap = (deel.evenementenpad & "/" & ComboBox1.Text)
 
 
         '........................CONTROLEER OF ALLE BESTANDEN PRESENT ZIJN...................................

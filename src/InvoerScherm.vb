@@ -121,7 +121,7 @@ Partial Public Class InvoerScherm
         Dim di As New IO.DirectoryInfo(evenementenpad)
         Dim diar1 As IO.DirectoryInfo() = di.GetDirectories()
         For Each d In diar1
-            ComboBox1.Items.Add(d.ToString())
+            ComboBox1.Items.Add(d.Name)
         Next
         
 
@@ -134,7 +134,7 @@ Partial Public Class InvoerScherm
         Dim textline As String
         ' Each line of the file becomes one item, including any blank lines. The name must still
         ' exist under datapad, or OpenText throws.
-        objFile = System.IO.File.OpenText(datapad & "\" & ComboBoxLijst.Text)
+        objFile = System.IO.File.OpenText(datapad & "/" & ComboBoxLijst.Text)
         textline = objFile.ReadLine
         CheckedListBox1.Items.Clear()
         While Not textline Is Nothing

@@ -24,11 +24,11 @@ Public Class Scores
         ' The round chosen cannot go past the number of rounds played.
         NumericUpDown1.Maximum = wedstrijden
         Label32.Text = "Max. Score = " + LTrim(Str(maxscore)) + "."
-        If Not My.Computer.FileSystem.FileExists(evenementenmap + "\nulscore.inf") Then
+        If Not My.Computer.FileSystem.FileExists(evenementenmap + "/nulscore.inf") Then
             nulscore = 0
         Else
             Dim objStreamReader As StreamReader
-            objStreamReader = File.OpenText(evenementenmap + "\nulscore.inf")
+            objStreamReader = File.OpenText(evenementenmap + "/nulscore.inf")
             ' The file holds Str(nulscore), either " 0" or "-1", converted implicitly to Single.
             nulscore = objStreamReader.ReadLine()
             objStreamReader.Close()
@@ -398,7 +398,7 @@ Public Class Scores
         ' geblokkeerd is set on every call, even when tempsingle stops the file write.
         geblokkeerd = True 'Als er geen lege regels meer zijn bestand blokkeren enleeg maken
         If tempsingle = 0 Then
-            Dim objWrite As New System.IO.StreamWriter(evenementenmap + "\lock.inf")
+            Dim objWrite As New System.IO.StreamWriter(evenementenmap + "/lock.inf")
             objWrite.WriteLine(Str(geblokkeerd))
             objWrite.Close()
             MsgBox("Alle scores zijn ingevuld." & vbNewLine & "Bestand geblokkeerd.")
@@ -647,7 +647,7 @@ Public Class Scores
             Next
             ' The StreamWriter replaces the whole file, so every row is rewritten, not only this
             ' round's.
-            txtscore = New System.IO.StreamWriter(evenementenmap + "\hoofdschema.inf")
+            txtscore = New System.IO.StreamWriter(evenementenmap + "/hoofdschema.inf")
             txtscore.WriteLine(strbuffer)
             txtscore.Close()
             MaskedTextBoxTeampunt.Text = Nothing
@@ -976,7 +976,7 @@ Public Class Scores
         End If
 
         ' lock.inf is rewritten even when the user answers No and keeps the lock.
-        Dim objWrite As New System.IO.StreamWriter(evenementenmap + "\lock.inf")
+        Dim objWrite As New System.IO.StreamWriter(evenementenmap + "/lock.inf")
         objWrite.WriteLine(Str(geblokkeerd))
         objWrite.Close()
 
@@ -1057,11 +1057,11 @@ Public Class Scores
             Next
         Next
         Dim txtscore As StreamWriter
-        txtscore = New System.IO.StreamWriter(evenementenmap + "\hoofdschema.inf")
+        txtscore = New System.IO.StreamWriter(evenementenmap + "/hoofdschema.inf")
         txtscore.WriteLine(strbuffer)
         txtscore.Close()
         Dim txtscore1 As StreamWriter
-        txtscore1 = New System.IO.StreamWriter(evenementenmap + "\nulscore.inf")
+        txtscore1 = New System.IO.StreamWriter(evenementenmap + "/nulscore.inf")
         txtscore1.WriteLine(Str(nulscore))
         txtscore1.Close()
 

@@ -61,7 +61,7 @@ Public Class Wijzigknoppen
                 If My.Computer.FileSystem.DirectoryExists(datapad) = False Then
                     My.Computer.FileSystem.CreateDirectory(datapad)
                 End If
-                Dim file As New System.IO.StreamWriter(datapad & "\" & TextBox3.Text)
+                Dim file As New System.IO.StreamWriter(datapad & "/" & TextBox3.Text)
                 ' sysinf already ends in vbCrLf, so WriteLine leaves an empty last line. The
                 ' loader reads only eight lines, so that line is ignored.
                 file.WriteLine(sysinf)
@@ -95,7 +95,7 @@ Public Class Wijzigknoppen
         ' changed.
         TextBox3.Text = ComboBox1.Text
         If bestand <> Nothing Then
-            Dim file As System.IO.StreamReader = System.IO.File.OpenText(datapad & "\" & bestand)
+            Dim file As System.IO.StreamReader = System.IO.File.OpenText(datapad & "/" & bestand)
             ' Lines are read in the same order Button2_Click writes them. Keep both lists in step
             ' when adding or moving a setting.
             TextBox1.Text = file.ReadLine

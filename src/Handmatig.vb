@@ -1,0 +1,3 @@
+Public Class Handmatig
+    Inherits System.Windows.Forms.Form
+End Class

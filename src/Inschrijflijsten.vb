@@ -1,0 +1,3 @@
+Public Class Inschrijflijsten
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Kaartjes
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Maaklijsten
+    Inherits System.Windows.Forms.Form
+End Class

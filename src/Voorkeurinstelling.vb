@@ -1,0 +1,3 @@
+Public Class Voorkeurinstelling
+    Inherits System.Windows.Forms.Form
+End Class

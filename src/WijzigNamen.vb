@@ -1,0 +1,3 @@
+Public Class WijzigNamen
+    Inherits System.Windows.Forms.Form
+End Class

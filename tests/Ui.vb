@@ -1,0 +1,65 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: runs the program's screens inside the test process. Every message box that a
+''' screen shows is answered by a timer (the next queued answer, else OK) and its text is kept.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Berichten As New List(Of String)
+    Public ReadOnly Fouten As New List(Of Exception)
+    Private ReadOnly antwoorden As New Queue(Of DialogResult)
+    Private WithEvents klok As Timer
+
+    ''' <summary>A new working folder with the install file, loaded through the main menu.</summary>
+    Public Function Start() As CompetitieMenu
+        Dim map As String = Path.Combine(Path.GetTempPath(), "petanque-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(map)
+        Environment.CurrentDirectory = map
+        ' The data that ships with the program, copied as the start script copies it.
+        Directory.CreateDirectory(map & "/data")
+        For Each bestand In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data"))
+            File.Copy(bestand, map & "/data/" & Path.GetFileName(bestand))
+        Next
+        File.WriteAllLines("c:\Program Files\Petanque\voorkeur.txt", {map & "/data", map & "/wedstrijden", "(c) Testclub", "True"})
+        Berichten.Clear()
+        antwoorden.Clear()
+        Fouten.Clear()
+        If klok Is Nothing Then
+            klok = New Timer With {.Interval = 50}
+            klok.Start()
+            AddHandler Application.ThreadException, Sub(s, e) Fouten.Add(e.Exception)
+        End If
+        deel.invoer = False
+        deel.spelersteller = 0
+        Dim menu As New CompetitieMenu
+        menu.Show()
+        Return menu
+    End Function
+
+    Public Sub Antwoord(ByVal ParamArray keuzes() As DialogResult)
+        For Each k In keuzes
+            antwoorden.Enqueue(k)
+        Next
+    End Sub
+
+    Private Sub klok_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles klok.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            Dim veld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If veld IsNot Nothing Then
+                Berichten.Add(CStr(veld.GetValue(f)))
+                f.DialogResult = If(antwoorden.Count > 0, antwoorden.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs a control's Click as a user's click does.</summary>
+    Public Sub Klik(ByVal knop As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Toon(ByVal scherm As Form)
+        scherm.Show()
+        Application.DoEvents()
+    End Sub
+End Module
