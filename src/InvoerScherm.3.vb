@@ -333,7 +333,7 @@ Partial Public Class InvoerScherm
     End Sub
 
 
-    Private Sub InvoerScherm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InvoerScherm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Starts at 3 matches and keeps the label and wedstrijden in step with the TrackBar.
         TrackBarWedstrijden.Value = 3
@@ -342,7 +342,15 @@ Partial Public Class InvoerScherm
         Button19.Enabled = False
     End Sub
 
+    Private wijzigtLijstNaam As Boolean
+
     Sub WijzigLijstNaam()
+        ' Under Mono adding to or removing from a sorted box moves its selection and raises
+        ' SelectedIndexChanged again; the choices are kept here and put back at the end.
+        If wijzigtLijstNaam Then Exit Sub
+        wijzigtLijstNaam = True
+        Dim letters() As ComboBox = {LijstNaam1, LijstNaam2, LijstNaam3, LijstNaam4, LijstNaam5, LijstNaam6}
+        Dim gekozen() As String = letters.Select(Function(l) l.Text).ToArray
 
         Dim tus As String
         Dim j As Integer
@@ -383,36 +391,41 @@ Partial Public Class InvoerScherm
 
         ' Removes each box's chosen letter from the other five, never from itself, so no two lists
         ' can pick the same letter. Removing a letter a box does not hold does nothing.
-        LijstNaam2.Items.Remove(LijstNaam1.Text)
-        LijstNaam3.Items.Remove(LijstNaam1.Text)
-        LijstNaam4.Items.Remove(LijstNaam1.Text)
-        LijstNaam5.Items.Remove(LijstNaam1.Text)
-        LijstNaam6.Items.Remove(LijstNaam1.Text)
-        LijstNaam1.Items.Remove(LijstNaam2.Text)
-        LijstNaam3.Items.Remove(LijstNaam2.Text)
-        LijstNaam4.Items.Remove(LijstNaam2.Text)
-        LijstNaam5.Items.Remove(LijstNaam2.Text)
-        LijstNaam6.Items.Remove(LijstNaam2.Text)
-        LijstNaam1.Items.Remove(LijstNaam3.Text)
-        LijstNaam2.Items.Remove(LijstNaam3.Text)
-        LijstNaam4.Items.Remove(LijstNaam3.Text)
-        LijstNaam5.Items.Remove(LijstNaam3.Text)
-        LijstNaam6.Items.Remove(LijstNaam3.Text)
-        LijstNaam1.Items.Remove(LijstNaam4.Text)
-        LijstNaam2.Items.Remove(LijstNaam4.Text)
-        LijstNaam3.Items.Remove(LijstNaam4.Text)
-        LijstNaam5.Items.Remove(LijstNaam4.Text)
-        LijstNaam6.Items.Remove(LijstNaam4.Text)
-        LijstNaam1.Items.Remove(LijstNaam5.Text)
-        LijstNaam2.Items.Remove(LijstNaam5.Text)
-        LijstNaam3.Items.Remove(LijstNaam5.Text)
-        LijstNaam4.Items.Remove(LijstNaam5.Text)
-        LijstNaam6.Items.Remove(LijstNaam5.Text)
-        LijstNaam1.Items.Remove(LijstNaam6.Text)
-        LijstNaam2.Items.Remove(LijstNaam6.Text)
-        LijstNaam3.Items.Remove(LijstNaam6.Text)
-        LijstNaam4.Items.Remove(LijstNaam6.Text)
-        LijstNaam5.Items.Remove(LijstNaam6.Text)
+        LijstNaam2.Items.Remove(gekozen(0))
+        LijstNaam3.Items.Remove(gekozen(0))
+        LijstNaam4.Items.Remove(gekozen(0))
+        LijstNaam5.Items.Remove(gekozen(0))
+        LijstNaam6.Items.Remove(gekozen(0))
+        LijstNaam1.Items.Remove(gekozen(1))
+        LijstNaam3.Items.Remove(gekozen(1))
+        LijstNaam4.Items.Remove(gekozen(1))
+        LijstNaam5.Items.Remove(gekozen(1))
+        LijstNaam6.Items.Remove(gekozen(1))
+        LijstNaam1.Items.Remove(gekozen(2))
+        LijstNaam2.Items.Remove(gekozen(2))
+        LijstNaam4.Items.Remove(gekozen(2))
+        LijstNaam5.Items.Remove(gekozen(2))
+        LijstNaam6.Items.Remove(gekozen(2))
+        LijstNaam1.Items.Remove(gekozen(3))
+        LijstNaam2.Items.Remove(gekozen(3))
+        LijstNaam3.Items.Remove(gekozen(3))
+        LijstNaam5.Items.Remove(gekozen(3))
+        LijstNaam6.Items.Remove(gekozen(3))
+        LijstNaam1.Items.Remove(gekozen(4))
+        LijstNaam2.Items.Remove(gekozen(4))
+        LijstNaam3.Items.Remove(gekozen(4))
+        LijstNaam4.Items.Remove(gekozen(4))
+        LijstNaam6.Items.Remove(gekozen(4))
+        LijstNaam1.Items.Remove(gekozen(5))
+        LijstNaam2.Items.Remove(gekozen(5))
+        LijstNaam3.Items.Remove(gekozen(5))
+        LijstNaam4.Items.Remove(gekozen(5))
+        LijstNaam5.Items.Remove(gekozen(5))
+        For l As Integer = 0 To 5
+            letters(l).SelectedIndex = -1
+            letters(l).SelectedIndex = letters(l).Items.IndexOf(gekozen(l))
+        Next
+        wijzigtLijstNaam = False
     End Sub
 
     ''' <summary>

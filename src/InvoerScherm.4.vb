@@ -404,7 +404,7 @@ Partial Public Class InvoerScherm
         '...............................................................................................................TEAMS
         'team1
         MyFile = File.OpenText(wedstrijdfolder & "team1.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 600
                 deel.team1(teller, teller1) = MyFile.ReadLine
             Next
@@ -412,7 +412,7 @@ Partial Public Class InvoerScherm
         MyFile.Close()
         'team2---------------------------------------------------------------
         MyFile = File.OpenText(wedstrijdfolder & "team2.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 100
                 deel.team2(teller, teller1) = MyFile.ReadLine
             Next
@@ -420,7 +420,7 @@ Partial Public Class InvoerScherm
         MyFile.Close()
         'team3------------------------------------------------------------
         MyFile = File.OpenText(wedstrijdfolder & "team3.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 100
                 deel.team3(teller, teller1) = MyFile.ReadLine
             Next
@@ -428,7 +428,7 @@ Partial Public Class InvoerScherm
         MyFile.Close()
         'team4---------------------------------------------------------------
         MyFile = File.OpenText(wedstrijdfolder & "team4.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 100
                 deel.team4(teller, teller1) = MyFile.ReadLine
             Next
@@ -436,7 +436,7 @@ Partial Public Class InvoerScherm
         MyFile.Close()
         'team5-------------------------------------------------------------
         MyFile = File.OpenText(wedstrijdfolder & "team5.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 100
                 deel.team5(teller, teller1) = MyFile.ReadLine
             Next
@@ -444,7 +444,7 @@ Partial Public Class InvoerScherm
         MyFile.Close()
         'team6------------------------------------------------------------
         MyFile = File.OpenText(wedstrijdfolder & "team6.inf")
-        For teller = 1 To 23
+        For teller = 1 To 24
             For teller1 = 1 To 100
                 deel.team6(teller, teller1) = MyFile.ReadLine
             Next
@@ -473,6 +473,14 @@ Partial Public Class InvoerScherm
         MyFile.Close()
 
 
+        Menuknoppen()
+        MsgBox("De gekozen wedstrijd is geladen")
+        ' From here on the shared state counts as loaded, whatever the file held.
+        deel.invoer = True
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Menuknoppen()
         'De menuknoppen worden ingeschakeld.
 
         CompetitieMenu.Button3.Enabled = True
@@ -485,10 +493,6 @@ Partial Public Class InvoerScherm
         CompetitieMenu.Button8.Enabled = True
         CompetitieMenu.Button9.Enabled = True
         CompetitieMenu.Button10.Enabled = True
-        MsgBox("De gekozen wedstrijd is geladen")
-        ' From here on the shared state counts as loaded, whatever the file held.
-        deel.invoer = True
-        Me.WindowState = FormWindowState.Minimized
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click

@@ -60,6 +60,8 @@ Public Module Ui
 
     Public Sub Toon(ByVal scherm As Form)
         scherm.Show()
+        ' A window gets no focus from a window manager under Xvfb: raise Activated as focus does.
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(scherm, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 End Module
