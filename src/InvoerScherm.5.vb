@@ -247,7 +247,7 @@ Partial Public Class InvoerScherm
     ''' The team row of a round: its number and members, found by number or by member id in team1
     ''' to team6. Nothing when no team fits.
     ''' </summary>
-    Private Shared Function Teamregel(ByVal ronde As Integer, ByVal waarde As String, ByVal opnummer As Boolean) As String()
+    Public Shared Function Teamregel(ByVal ronde As Integer, ByVal waarde As String, ByVal opnummer As Boolean) As String()
         Dim teams As String()(,) = {team1, team2, team3, team4, team5, team6}
         Dim aantal() As Integer = {teamlijst1, teamlijst2, teamlijst3, teamlijst4, teamlijst5, teamlijst6}
         Dim k As Integer = ronde * 4 - 3

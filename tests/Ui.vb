@@ -48,6 +48,10 @@ Public Module Ui
             If veld IsNot Nothing Then
                 Berichten.Add(CStr(veld.GetValue(f)))
                 f.DialogResult = If(antwoorden.Count > 0, antwoorden.Dequeue(), DialogResult.OK)
+            ElseIf TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
+                ' A preview is closed once it has been shown and drawn its pages.
+                f.Refresh()
+                f.Close()
             End If
         Next
     End Sub
@@ -57,6 +61,16 @@ Public Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
+
+    ''' <summary>Runs a print preview button and counts the pages its document draws.</summary>
+    Public Function Voorbeeld(ByVal knop As Button, ByVal document As Drawing.Printing.PrintDocument) As Integer
+        Dim paginas As Integer = 0
+        Dim teller As Drawing.Printing.PrintPageEventHandler = Sub(s, e) paginas += 1
+        AddHandler document.PrintPage, teller
+        Klik(knop)
+        RemoveHandler document.PrintPage, teller
+        Return paginas
+    End Function
 
     Public Sub Toon(ByVal scherm As Form)
         scherm.Show()
