@@ -49,9 +49,9 @@ Public Module Ui
                 Berichten.Add(CStr(veld.GetValue(f)))
                 f.DialogResult = If(antwoorden.Count > 0, antwoorden.Dequeue(), DialogResult.OK)
             ElseIf TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
-                ' A preview is closed once it has been shown and drawn its pages.
-                f.Refresh()
-                f.Close()
+                ' A preview is closed once its control holds the pages it drew.
+                Dim voorbeeld = DirectCast(f, PrintPreviewDialog).PrintPreviewControl
+                If voorbeeld.GetType().GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(voorbeeld) IsNot Nothing Then f.Close()
             End If
         Next
     End Sub
