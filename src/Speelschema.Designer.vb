@@ -107,6 +107,7 @@ Partial Class Speelschema
         '
         'DataGridViewSchema
         '
+        Me.DataGridViewSchema.AllowUserToAddRows = False
         Me.DataGridViewSchema.AllowUserToResizeColumns = False
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridViewSchema.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1

@@ -170,7 +170,7 @@ Public Class Speelschema
         If wedstrijden > 3 Then printlandscape = True Else printlandscape = False
         algemeen = "Speelschema. Verkort overzicht met teamnummers"
         DataGridViewSchema.ColumnCount = wedstrijden * 3
-        DataGridViewSchema.Rows.Add(rondelijst1 - 1)
+        DataGridViewSchema.Rows.Add(rondelijst1)
         cw = 50
         c0 = 15
         Zetkolommen()
@@ -214,7 +214,7 @@ Public Class Speelschema
         If wedstrijden > 3 Then printlandscape = True Else printlandscape = False
         algemeen = "Speelschema. Verkort overzicht met spelersnummers."
         DataGridViewSchema.ColumnCount = wedstrijden * 3
-        DataGridViewSchema.Rows.Add(rondelijst1 - 1)
+        DataGridViewSchema.Rows.Add(rondelijst1)
         cw = 83
         c0 = 15
         Zetkolommen()
@@ -359,7 +359,7 @@ Public Class Speelschema
         If wedstrijden > 3 Then printlandscape = True Else printlandscape = False
         algemeen = "Speelschema. Verkort overzicht op naam - nummer."
         DataGridViewSchema.ColumnCount = wedstrijden * 3
-        DataGridViewSchema.Rows.Add(spelersteller - 1)
+        DataGridViewSchema.Rows.Add(spelersteller)
         cw = 80
         c0 = 135
         Zetkolommen()
@@ -397,6 +397,10 @@ Public Class Speelschema
     ''' "Ronde" and r, so the pair reads "Ronde r". Only rounds up to 6 are set.
     ''' </summary>
     Private Sub Zetkolommen()
+        ' Mono refuses a Width below MinimumWidth (5 by default); the spacers are 2 wide.
+        For Each col As DataGridViewColumn In DataGridViewSchema.Columns
+            col.MinimumWidth = 2
+        Next
         DataGridViewSchema.Columns(0).Width = c0
         DataGridViewSchema.Columns(0).HeaderText = "Naam"
         DataGridViewSchema.Columns(1).Width = cw
@@ -462,7 +466,7 @@ Public Class Speelschema
         If wedstrijden > 3 Then printlandscape = True Else printlandscape = False
         algemeen = "Speelschema. Verkort overzicht op nummer - naam."
         DataGridViewSchema.ColumnCount = wedstrijden * 3
-        DataGridViewSchema.Rows.Add(spelersteller - 1)
+        DataGridViewSchema.Rows.Add(spelersteller)
         cw = 80
         c0 = 135
         Zetkolommen()

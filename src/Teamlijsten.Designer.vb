@@ -117,6 +117,7 @@ Partial Class Teamlijsten
         '
         'DataGridViewDeelnemers
         '
+        Me.DataGridViewDeelnemers.AllowUserToAddRows = False
         Me.DataGridViewDeelnemers.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

@@ -12,11 +12,11 @@ Public Class Teamlijsten
         ' gegevens opruimen
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 1."
-        ' Rows.Add(n - 1) plus the grid's empty new-row line gives exactly n usable rows, so
-        ' namenlijst1score must equal the number of players whose code starts with
+        ' Rows.Add(n) gives exactly n rows (the grid has no new-row line: Mono keeps no values
+        ' in it), so namenlijst1score must equal the number of players whose code starts with
         ' namenlijst1scoreletter. More matches run past the last row. A score of 0 throws, which
         ' is why Load disables this button then.
-        DataGridViewDeelnemers.Rows.Add((namenlijst1score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst1score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -38,7 +38,7 @@ Public Class Teamlijsten
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 2."
         ' Same row rule as list 1: namenlijst2score must equal the number of matching players.
-        DataGridViewDeelnemers.Rows.Add((namenlijst2score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst2score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -56,7 +56,7 @@ Public Class Teamlijsten
 
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 3."
-        DataGridViewDeelnemers.Rows.Add((namenlijst3score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst3score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -74,7 +74,7 @@ Public Class Teamlijsten
 
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 4."
-        DataGridViewDeelnemers.Rows.Add((namenlijst4score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst4score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -92,7 +92,7 @@ Public Class Teamlijsten
 
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 5."
-        DataGridViewDeelnemers.Rows.Add((namenlijst5score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst5score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -111,7 +111,7 @@ Public Class Teamlijsten
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers in lijst 6."
         ' Same row rule as list 1, for list 6.
-        DataGridViewDeelnemers.Rows.Add((namenlijst6score) - 1)
+        DataGridViewDeelnemers.Rows.Add(namenlijst6score)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -135,8 +135,8 @@ Public Class Teamlijsten
         teller3 = spelersteller
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers."
-        ' Same n - 1 plus new-row line rule, so all spelersteller players fit.
-        DataGridViewDeelnemers.Rows.Add((spelersteller) - 1)
+        ' Same row rule, so all spelersteller players fit.
+        DataGridViewDeelnemers.Rows.Add(spelersteller)
 
         teller2 = 0.0
         For teller1 = 1 To spelersteller Step 1
@@ -288,7 +288,7 @@ Public Class Teamlijsten
 
 
         ' aantalvul counts the lists that have players. Each empty list gets its button disabled,
-        ' because Rows.Add(-1) would throw.
+        ' because Rows.Add(0) would throw.
         If namenlijst1score = 0 Then
             Lijst1.Enabled = False
             aantalvul = aantalvul - 1

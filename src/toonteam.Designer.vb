@@ -91,6 +91,7 @@ Partial Class ToonTeam
         '
         'DataGridViewTeams
         '
+        Me.DataGridViewTeams.AllowUserToAddRows = False
         Me.DataGridViewTeams.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

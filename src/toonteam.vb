@@ -18,11 +18,10 @@ Public Class ToonTeam
         ' for the list shown before printing.
         algemeen = "Overzicht van alle teams in lijst 1."
 
-        ' Rows.Add gets one less than the team count because the grid's own new-row line, kept by
-        ' the default AllowUserToAddRows, supplies the last index. For example, 8 teams give 7
-        ' added rows plus that line, indices 0 to 7. With 0 teams the count is -1 and Rows.Add
-        ' throws, which is why Load disables this button for an empty list.
-        DataGridViewTeams.Rows.Add(teamlijst1 - 1)
+        ' Rows.Add gets the team count; the grid has no new-row line, as Mono keeps no values in
+        ' it. For example, 8 teams give rows 0 to 7. With 0 teams Rows.Add throws, which is why
+        ' Load disables this button for an empty list.
+        DataGridViewTeams.Rows.Add(teamlijst1)
 
         rij = 1
         i = 0
@@ -98,7 +97,7 @@ Public Class ToonTeam
         DataGridViewTeams.Rows.Clear()
 
         algemeen = "Overzicht van alle teams in lijst 2."
-        DataGridViewTeams.Rows.Add(teamlijst2 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst2)
 
         rij = 1
         i = 0
@@ -166,7 +165,7 @@ Public Class ToonTeam
 
         algemeen = "Overzicht van alle teams in lijst 3."
 
-        DataGridViewTeams.Rows.Add(teamlijst3 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst3)
 
         rij = 1
         i = 0
@@ -235,7 +234,7 @@ Public Class ToonTeam
 
         algemeen = "Overzicht van alle teams in lijst 4."
 
-        DataGridViewTeams.Rows.Add(teamlijst4 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst4)
 
         rij = 1
         i = 0
@@ -304,7 +303,7 @@ Public Class ToonTeam
 
         algemeen = "Overzicht van alle teams in lijst 5."
 
-        DataGridViewTeams.Rows.Add(teamlijst5 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst5)
 
         rij = 1
         i = 0
@@ -372,7 +371,7 @@ Public Class ToonTeam
         DataGridViewTeams.Rows.Clear()
 
         algemeen = "Overzicht van alle teams in lijst 6."
-        DataGridViewTeams.Rows.Add(teamlijst6 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst6)
 
         rij = 1
         i = 0
@@ -436,10 +435,9 @@ Public Class ToonTeam
 
         algemeen = "Overzicht van alle teams in de lijsten."
 
-        ' Alle shows one grid row per team over all six lists, minus one for the new-row line as
-        ' in Lijst1_Click. Load enables this button only when at least two lists have teams, so
+        ' Alle shows one grid row per team over all six lists, as in Lijst1_Click. Load enables this button only when at least two lists have teams, so
         ' the count is at least 1.
-        DataGridViewTeams.Rows.Add(teamlijst1 + teamlijst2 + teamlijst3 + teamlijst4 + teamlijst5 + teamlijst6 - 1)
+        DataGridViewTeams.Rows.Add(teamlijst1 + teamlijst2 + teamlijst3 + teamlijst4 + teamlijst5 + teamlijst6)
         rij = 1
         i = 0
 
