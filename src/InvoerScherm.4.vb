@@ -224,6 +224,8 @@ Partial Public Class InvoerScherm
 
         MyFile = File.OpenText(wedstrijdfolder & "teamlijst.inf")
         Dim teller1, teller As Integer
+        ' Scores.zoekteams ReDims teamlijst to the players of the competition it showed.
+        ReDim deel.teamlijst(600, 7)
         For teller = 1 To 600
             For teller1 = 1 To 7
                 deel.teamlijst(teller, teller1) = MyFile.ReadLine

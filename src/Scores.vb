@@ -492,8 +492,8 @@ Public Class Scores
         ' comparison ignores case.
         If ComboBox7.Text = "" Or ComboBox7.Text = "Zoek" Then
             txterror = txterror + "1: U moet nog een speler of team kiezen voor de in te voeren score" & vbCrLf
-            MaskedTextBoxTeampunt.Text = Nothing
-            MaskedTextBoxTegenpunt.Text = Nothing
+            MaskedTextBoxTeampunt.Text = ""
+            MaskedTextBoxTegenpunt.Text = ""
             check = False
         End If
         ' Together with check 3, this leaves one side at maxscore and the other below it as the
@@ -650,8 +650,8 @@ Public Class Scores
             txtscore = New System.IO.StreamWriter(evenementenmap + "/hoofdschema.inf")
             txtscore.WriteLine(strbuffer)
             txtscore.Close()
-            MaskedTextBoxTeampunt.Text = Nothing
-            MaskedTextBoxTegenpunt.Text = Nothing
+            MaskedTextBoxTeampunt.Text = ""
+            MaskedTextBoxTegenpunt.Text = ""
 
             ' Rebuilding the lists drops the saved entry from the open list. If it was the last
             ' open result, Zoeklegeregels calls blokkeer.
@@ -915,8 +915,8 @@ Public Class Scores
             tegenspeler2score.Text = Nothing
             tegenspeler3score.Text = Nothing
 
-        ElseIf Val(Teamteampunt.Text) = 13 Then
-            nu = 13
+        ElseIf Val(Teamteampunt.Text) = maxscore Then
+            nu = maxscore
             te = Val(Tegenteampunt.Text)
             Teamteamscore.Text = Str(nu - te)
             teamspeler1score.Text = Str(nu - te)
@@ -927,8 +927,8 @@ Public Class Scores
             tegenspeler2score.Text = Str(te - nu)
             tegenspeler3score.Text = Str(te - nu)
 
-        ElseIf Val(Teamteampunt.Text) <> 13 Then
-            te = 13
+        ElseIf Val(Teamteampunt.Text) <> maxscore Then
+            te = maxscore
             nu = Val(Teamteampunt.Text)
             Teamteamscore.Text = Str(nu - te)
             teamspeler1score.Text = Str(nu - te)
@@ -949,8 +949,8 @@ Public Class Scores
     End Sub 'Zoekt scores voor Beeld
 
     Private Sub Wislijst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wislijst.Click
-        MaskedTextBoxTeampunt.Text = Nothing
-        MaskedTextBoxTegenpunt.Text = Nothing
+        MaskedTextBoxTeampunt.Text = ""
+        MaskedTextBoxTegenpunt.Text = ""
     End Sub
 
     ''' <summary>

@@ -1,6 +1,6 @@
 Public Class MaakTeamsTests
     ''' <summary>Fills the entry screen as a user does and presses "Maak teams automatisch".</summary>
-    Public Shared Function Maak(ByVal naam As String, ByVal lijsten As String(), ByVal spel As String, ByVal soort As String, ByVal mixen As String, ByVal elke As Boolean, ByVal afwijk As String, ByVal paring As String, ByVal rondes As Integer) As InvoerScherm
+    Public Shared Function Maak(ByVal naam As String, ByVal lijsten As String(), ByVal spel As String, ByVal soort As String, ByVal mixen As String, ByVal elke As Boolean, ByVal afwijk As String, ByVal paring As String, ByVal rondes As Integer, Optional ByVal maximum As Integer = 13) As InvoerScherm
         Dim scherm As New InvoerScherm
         Ui.Toon(scherm)
         Dim boxen() As ComboBox = {scherm.DeelnemersLijst1, scherm.Deelnemerslijst2, scherm.Deelnemerslijst3}
@@ -22,6 +22,7 @@ Public Class MaakTeamsTests
         End If
         scherm.ComboBox2.SelectedItem = paring
         scherm.TrackBarWedstrijden.Value = rondes
+        scherm.NumericUpDown2.Value = maximum
         Ui.Klik(scherm.Button9)
         Return scherm
     End Function

@@ -29,8 +29,11 @@ Public Module Ui
             klok.Start()
             AddHandler Application.ThreadException, Sub(s, e) Fouten.Add(e.Exception)
         End If
+        ' The shared state as a new start of the program has it.
         deel.invoer = False
         deel.spelersteller = 0
+        deel.vrijgeven = False
+        deel.tempsingle = 0
         Dim menu As New CompetitieMenu
         menu.Show()
         Return menu
@@ -58,7 +61,12 @@ Public Module Ui
 
     ''' <summary>Runs a control's Click as a user's click does.</summary>
     Public Sub Klik(ByVal knop As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
+        Roep(knop, "OnClick")
+    End Sub
+
+    ''' <summary>Raises a control's event through its On method, e.g. "OnLeave".</summary>
+    Public Sub Roep(ByVal knop As Control, ByVal methode As String)
+        GetType(Control).GetMethod(methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 
