@@ -227,6 +227,7 @@ Partial Class InvoerScherm
         '
         'Tussenlijst
         '
+        Me.Tussenlijst.AcceptsReturn = True
         Me.Tussenlijst.Location = New System.Drawing.Point(473, 60)
         Me.Tussenlijst.Multiline = True
         Me.Tussenlijst.Name = "Tussenlijst"

@@ -108,6 +108,7 @@ Partial Class Maaklijsten
         '
         'TextBox1
         '
+        Me.TextBox1.AcceptsReturn = True
         Me.TextBox1.Location = New System.Drawing.Point(200, 28)
         Me.TextBox1.Multiline = True
         Me.TextBox1.Name = "TextBox1"
