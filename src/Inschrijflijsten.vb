@@ -92,9 +92,15 @@ Public Class Inschrijflijsten
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Prints on the printer chosen here. Mono's print preview has no working print button.
+    ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         PrintDialog1.Document = PrintDocument1
-        PrintDialog1.ShowDialog()
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            printregel = 0
+            PrintDocument1.Print()
+        End If
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click

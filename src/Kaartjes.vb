@@ -17,7 +17,7 @@ Public Class Kaartjes
             DataGridView1.Columns(k).Width = breedtes(k)
         Next
         DataGridView1.DefaultCellStyle.WrapMode = DataGridViewTriState.True
-        DataGridView1.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        DataGridView1.RowTemplate.Height = 48
         NumericUpDown1.Maximum = wedstrijden
         Toonronde()
     End Sub
@@ -84,9 +84,15 @@ Public Class Kaartjes
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Prints on the printer chosen here. Mono's print preview has no working print button.
+    ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         PrintDialog1.Document = PrintDocument1
-        PrintDialog1.ShowDialog()
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            printregel = 0
+            PrintDocument1.Print()
+        End If
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
