@@ -285,11 +285,12 @@ Public Class Speelschema
     ''' Finds the team whose number for round tempsingle equals zoekspeler and replaces zoekspeler
     ''' with its three names, also left in naam1 to naam3. Round r reads the number from column 4r -
     ''' 3 and the names from 4r - 2 to 4r; round 3 uses column 9, then 10 to 12. tempsingle must be
-    ''' 1 to 6. team1 to team6 are searched in order and the first match wins. Without a match,
-    ''' zoekspeler and naam1 to naam3 keep their previous values.
+    ''' 1 to 6. team1 to team6 are searched in order and the first match wins. Without a match
+    ''' (BBBBB, the bye) zoekspeler stays and naam1 holds it, naam2 and naam3 empty.
     ''' </summary>
     Private Sub Zoekteam()
         Dim idx0 As Single
+        naam1 = zoekspeler : naam2 = Nothing : naam3 = Nothing
         If tempsingle = 1 Then idx0 = 2
         If tempsingle = 2 Then idx0 = 6
         If tempsingle = 3 Then idx0 = 10

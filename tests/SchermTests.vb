@@ -172,6 +172,9 @@ Public Class SchermTests
         Assert.Equal(" 1", scherm.DataGridViewSchema.Rows(0).Cells(0).Value)
         Dim lid = MaakTeamsTests.Teams(3).Single(Function(t) t(0) = deel.schema1(5, 1))(1)
         Assert.StartsWith(lid & "-" & deel.hoofdschema(2, Enumerable.Range(1, 10).Single(Function(s) deel.hoofdschema(1, s) = lid)), CStr(scherm.DataGridViewSchema.Rows(0).Cells(1).Value))
+        ' The team with a bye plays BBBBB, not its own members.
+        Dim rust = Enumerable.Range(1, deel.rondelijst1).Single(Function(m) deel.schema1(6, m) = "BBBBB")
+        Assert.StartsWith("BBBBB", CStr(scherm.DataGridViewSchema.Rows(rust - 1).Cells(2).Value))
         scherm.CheckBaan.Checked = False
         Assert.Equal("", scherm.DataGridViewSchema.Rows(0).Cells(0).Value)
         Assert.Equal(1, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocumentSchema))
