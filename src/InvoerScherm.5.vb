@@ -54,6 +54,7 @@ Partial Public Class InvoerScherm
         End If
         If My.Computer.FileSystem.DirectoryExists(evenementenpad & "/" & TextBox1.Text) Then
             If MsgBox("Deze wedstrijd bestaat al. Wilt u hem overschrijven?", MsgBoxStyle.YesNo, "Waarschuwing") <> vbYes Then Exit Sub
+            My.Computer.FileSystem.DeleteDirectory(evenementenpad & "/" & TextBox1.Text, FileIO.DeleteDirectoryOption.DeleteAllContents)
         End If
 
         '........................DEEL VULLEN...................................

@@ -95,6 +95,15 @@ Public Class MaakTeamsTests
         Assert.Equal(9, deel.namenlijst1score)
         Assert.Equal("B", deel.namenlijst2scoreletter)
         ControleerSamenhang()
+        ' Making it again asks first; No keeps the saved competition, Yes replaces it whole.
+        File.WriteAllText(deel.evenementenmap & "/nulscore.inf", "-1")
+        Ui.Antwoord(DialogResult.No)
+        Maak("Voorjaar", {"A:4"}, "Doublette", "Naam", "Willekeurig mixen", True, "Ja", "Alles willekeurig mixen", 1)
+        Assert.Equal(16, deel.spelersteller)
+        Ui.Antwoord(DialogResult.Yes)
+        Maak("Voorjaar", {"A:4"}, "Doublette", "Naam", "Willekeurig mixen", True, "Ja", "Alles willekeurig mixen", 1)
+        Assert.Equal(4, deel.spelersteller)
+        Assert.False(File.Exists(deel.evenementenmap & "/nulscore.inf"))
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub
