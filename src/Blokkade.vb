@@ -16,9 +16,9 @@ Public Class Blokkade
             Dim wed As Single, sp As Integer
             For wed = 1 To deel.wedstrijden
                 For sp = 1 To deel.spelersteller
-                    ' Only row wed * 11 of each event is checked, and the first empty cell is
-                    ' enough to ask for confirmation.
-                    If deel.hoofdschema(wed * 11, sp) = Nothing Then
+                    ' Only the own points (row wed * 10 + 1) of each event are checked, and the
+                    ' first empty cell is enough to ask for confirmation.
+                    If deel.hoofdschema(wed * 10 + 1, sp) = Nothing Then
                         oengewoon = True
                         Exit For
                     End If

@@ -245,6 +245,7 @@ Partial Public Class InvoerScherm
                 deel.maxscore = 13
             End If
         End If
+        NumericUpDown2.Value = deel.maxscore
 
         '.................................................................................................DEELNEMERSLIJSTEN
 

@@ -116,6 +116,8 @@ Partial Public Class InvoerScherm
 
         RadioButton1.Checked = True
         ComboBox1.Items.Clear()
+        ' Mono selects the item that matches a kept text when the list opens, and loads it again.
+        ComboBox1.Text = ""
       
         ' Each subfolder of evenementenpad is offered as an entry.
         Dim di As New IO.DirectoryInfo(evenementenpad)

@@ -120,9 +120,9 @@ Public Class Scores
                 ' Stops at the first empty slot of teamlijst.
                 While teamlijst(regelteller, 1) <> Nothing
                     For spelernr = 1 To spelersteller
-                        If hoofdschema(startteller, spelernr) = "0" And hoofdschema(startteller, spelernr + 1) = "0" Then
+                        If hoofdschema(startteller, spelernr) = "0" And hoofdschema(startteller + 1, spelernr) = "0" Then
                             hoofdschema(startteller, spelernr) = Nothing 'Verwijder beide "0"en als geen scores zijn ingevooerd voor deze regel.
-                            hoofdschema(startteller, spelernr + 1) = Nothing
+                            hoofdschema(startteller + 1, spelernr) = Nothing
                         End If
                         ' Exit For adds each team once, on its first player with an empty points
                         ' row.
@@ -140,9 +140,9 @@ Public Class Scores
                 startteller = System.Convert.ToSingle((NumericUpDown1.Value * 10) + 1)
                 While teamlijst(regelteller, 1) <> Nothing
                     For spelernr = 1 To spelersteller
-                        If hoofdschema(startteller, spelernr) = "0" And hoofdschema(startteller, spelernr + 1) = "0" Then
+                        If hoofdschema(startteller, spelernr) = "0" And hoofdschema(startteller + 1, spelernr) = "0" Then
                             hoofdschema(startteller, spelernr) = Nothing 'Verwijder beide "0"en als geen scores zijn ingevooerd voor deze regel.
-                            hoofdschema(startteller, spelernr + 1) = Nothing
+                            hoofdschema(startteller + 1, spelernr) = Nothing
                         End If
                         If Not hoofdschema(startteller, spelernr) = Nothing AndAlso hoofdschema(startteller - 8, spelernr) = teamlijst(regelteller, 1) Then
                             ComboBox7.Items.Add(teamlijst(regelteller, 1))

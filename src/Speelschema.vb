@@ -539,8 +539,8 @@ Public Class Speelschema
             naam0 = zoekspeler
             Zoekteam()
             Zoeknaam()
-            ' CR LF puts the three players on separate lines. The wrapping cell style and AllCells
-            ' row sizing make the row tall enough, and the printout follows that height.
+            ' CR LF puts the three players on separate lines. The row is made tall enough below,
+            ' and the printout follows that height.
             tempstring = naam1 & Chr(13) & Chr(10) & naam2 & Chr(13) & Chr(10) & naam3
             DataGridViewSchema.Rows(idx0).Cells(1).Value = tempstring
             zoekspeler = schema1(idx, idx2)
@@ -549,6 +549,8 @@ Public Class Speelschema
             Zoeknaam()
             tempstring = naam1 & Chr(13) & Chr(10) & naam2 & Chr(13) & Chr(10) & naam3
             DataGridViewSchema.Rows(idx0).Cells(2).Value = tempstring
+            ' Mono does not size the rows to their cells: three lines, the cell's border and padding.
+            DataGridViewSchema.Rows(idx0).Height = DataGridViewSchema.Font.Height * 3 + 8
 
             If CheckBaan.Checked = True Then
                 ' The court number is the match's 1-based position in schema1 for this round.

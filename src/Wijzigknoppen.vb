@@ -39,7 +39,8 @@ Public Class Wijzigknoppen
         toev = True
         For Each reeds In ComboBox1.Items
             ' With Option Compare Text, names that differ only in case count as the same file.
-            If reeds = TextBox3.Text Then toev = False
+            ' A name typed without ".hfd" is saved with it below.
+            If reeds = TextBox3.Text Or reeds = TextBox3.Text & ".hfd" Then toev = False
         Next
         If toev = False Then
             gevonden = MsgBox("Wilt u de bestaande voorkeursinfo vervangen?", MsgBoxStyle.YesNo, "Bestand bestaat al !")
@@ -70,6 +71,11 @@ Public Class Wijzigknoppen
             End If
         End If
         sysinf = Nothing
+    End Sub
+
+    Private Sub Wijzigknoppen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono draws the wrapped lines of a text with CR LF line ends over earlier lines.
+        TextBox2.Text = TextBox2.Text.Replace(vbCrLf, Environment.NewLine)
     End Sub
 
     Private Sub Wijzigknoppen_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

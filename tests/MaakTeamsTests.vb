@@ -28,13 +28,14 @@ Public Class MaakTeamsTests
     End Function
 
     ''' <summary>Loads a competition through "Laad bestaande wedstrijd".</summary>
-    Public Shared Sub Laad(ByVal naam As String)
+    Public Shared Function Laad(ByVal naam As String) As InvoerScherm
         Dim scherm As New InvoerScherm
         Ui.Toon(scherm)
         scherm.ComboBox1.SelectedItem = naam
         Application.DoEvents()
         scherm.Close()
-    End Sub
+        Return scherm
+    End Function
 
     ''' <summary>The teams of a round: number and members, over team1 to team6.</summary>
     Public Shared Function Teams(ByVal ronde As Integer) As List(Of String())

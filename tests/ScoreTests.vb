@@ -83,6 +83,8 @@ Public Class ScoreTests
     Public Sub NoNegativeScoreAndMaximumFifteen()
         Dim menu = Ui.Start()
         MaakTeamsTests.Maak("Vijftien", {"A:8"}, "Doublette", "Naam", "Willekeurig mixen", False, "Ja", "Alles willekeurig mixen", 1, 15)
+        ' Loading it again shows its maximum on the entry screen.
+        Assert.Equal(15, MaakTeamsTests.Laad("Vijftien").NumericUpDown2.Value)
         Dim scores As New Scores
         Ui.Toon(scores)
         Assert.Equal("Max. Score = 15.", scores.Label32.Text)
@@ -105,9 +107,26 @@ Public Class ScoreTests
     End Sub
 
     <Fact>
+    Public Sub AZeroResultIsNoOpenMatch()
+        Dim menu = Ui.Start()
+        MaakTeamsTests.Maak("Nul", {"A:2", "B:2"}, "Tete a Tete", "Team", "", False, "", "lijst A speelt tegen lijst B", 2)
+        ' Both players of list A lost round 1 by 0 to 13, typed as Namen en scores wijzigen keeps it.
+        For s = 1 To 4
+            Dim verloren = deel.hoofdschema(1, s).StartsWith("A")
+            deel.hoofdschema(11, s) = If(verloren, "0", "13")
+            deel.hoofdschema(12, s) = If(verloren, "13", "0")
+        Next
+        Dim scores As New Scores
+        Ui.Toon(scores)
+        Assert.Empty(scores.ComboBox7.Items)
+        Assert.Equal({"0", "0", "13", "13"}, Enumerable.Range(1, 4).Select(Function(s) deel.hoofdschema(11, s)))
+        menu.Close()
+    End Sub
+
+    <Fact>
     Public Sub BlokkadeLocksAndUnlocksTheScores()
         Dim menu = Ui.Start()
-        MaakTeamsTests.Maak("Slot", {"A:4"}, "Doublette", "Naam", "Willekeurig mixen", False, "Ja", "Alles willekeurig mixen", 1)
+        MaakTeamsTests.Maak("Slot", {"A:4"}, "Doublette", "Naam", "Willekeurig mixen", False, "Ja", "Alles willekeurig mixen", 3)
         Dim slot As New Blokkade
         Ui.Toon(slot)
         Assert.True(slot.Blok2.Checked)
@@ -129,6 +148,17 @@ Public Class ScoreTests
         Assert.Equal("False", File.ReadAllText(deel.evenementenmap & "/lock.inf").Trim())
         Voer(scores, deel.schema1(1, 1), "13", "2")
         Assert.Equal("13", deel.hoofdschema(11, Spelers(deel.schema1(1, 1), 1)(0)).Trim())
+        ' With every round scored it locks without asking.
+        For s = 1 To 4
+            For r = 2 To 3
+                deel.hoofdschema(r * 10 + 1, s) = deel.hoofdschema(12, s)
+                deel.hoofdschema(r * 10 + 2, s) = deel.hoofdschema(11, s)
+            Next
+        Next
+        slot.Blok1.Checked = True
+        Ui.Klik(slot.BevestigInvoer)
+        Assert.DoesNotContain("Niet alle scores zijn ingevuld", Ui.Berichten(Ui.Berichten.Count - 2))
+        Assert.Equal("De wedstrijd is geblokkeerd.", Ui.Berichten.Last())
         menu.Close()
     End Sub
 
