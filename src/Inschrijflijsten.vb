@@ -56,6 +56,9 @@ Public Class Inschrijflijsten
 
     ''' <summary>The column headers, then the rows from printregel on until the page is full.</summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         Dim cellFormat As New StringFormat(StringFormatFlags.LineLimit)
         cellFormat.LineAlignment = StringAlignment.Center
         cellFormat.Trimming = StringTrimming.EllipsisCharacter
@@ -99,6 +102,8 @@ Public Class Inschrijflijsten
         PrintDialog1.Document = PrintDocument1
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             printregel = 0
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub

@@ -52,6 +52,9 @@ Public Class Kaartjes
 
     ''' <summary>Cards of 140 high, as many as fit on a page, from card printregel on.</summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         Dim topMargin As Single = Inschrijflijsten.Kop(e, "Wedstrijdkaartjes. Evenement: " + evenement)
         Dim breedte As Single = e.MarginBounds.Width
         Dim links As Single = e.MarginBounds.Left
@@ -91,6 +94,8 @@ Public Class Kaartjes
         PrintDialog1.Document = PrintDocument1
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             printregel = 0
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             PrintDocument1.Print()
         End If
     End Sub

@@ -11,7 +11,13 @@ Public Class Speelschema
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If lijstgevuld = False Then MsgBox("Kies eerst welk soort lijst u wenst!") : Exit Sub
-        ' Start the preview at the first grid row.
+        Pagina()
+        PrintPreviewDialogSchema.Document = PrintDocumentSchema
+        PrintPreviewDialogSchema.ShowDialog()
+    End Sub
+
+    ''' <summary>The first grid row, orientation and margins, for the preview and the print.</summary>
+    Private Sub Pagina()
         printregel = 0
         If printlandscape = True Then
             PrintDocumentSchema.DefaultPageSettings.Landscape = True
@@ -23,8 +29,6 @@ Public Class Speelschema
         ' and top margin set through page setup.
         PrintDocumentSchema.DefaultPageSettings.Margins.Left = 20
         PrintDocumentSchema.DefaultPageSettings.Margins.Top = 20
-        PrintPreviewDialogSchema.Document = PrintDocumentSchema
-        PrintPreviewDialogSchema.ShowDialog()
     End Sub
     ''' <summary>
     ''' Scales image to fit within size. With preserveAspectRatio, the smaller of the two ratios is
@@ -62,10 +66,13 @@ Public Class Speelschema
     ''' <summary>
     ''' Called once per page. printregel is the row cursor kept between calls, so each page redraws
     ''' logo, headings and column headers and then continues at the row where the previous page
-    ''' stopped. It is set back to 0 after the last row, so a later print from the preview starts
+    ''' stopped. It is set back to 0 after the last row, so a later print or preview starts
     ''' again at the top.
     ''' </summary>
     Private Sub PrintDocumentSchema_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentSchema.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         With DataGridViewSchema
             Dim strFormat As New StringFormat(StringFormatFlags.LineLimit)
 
@@ -143,7 +150,13 @@ Public Class Speelschema
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         PrintDialogSchema.Document = PrintDocumentSchema
-        PrintDialogSchema.ShowDialog()
+        ' OK prints the pages of the preview on the printer chosen here.
+        If PrintDialogSchema.ShowDialog() = DialogResult.OK Then
+            Pagina()
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocumentSchema.PrintController = New Printing.StandardPrintController
+            PrintDocumentSchema.Print()
+        End If
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click

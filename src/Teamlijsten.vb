@@ -179,6 +179,9 @@ Public Class Teamlijsten
     ''' printregel carries the next grid row from one page to the next.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         With DataGridViewDeelnemers
 
             Dim cellFormat As New StringFormat(StringFormatFlags.LineLimit)
@@ -340,8 +343,13 @@ Public Class Teamlijsten
 
         ' afdrukinstellingen
         PrintDialog1.Document = PrintDocument1
-        ' The dialog result is not used here; printing itself starts from the preview window.
-        PrintDialog1.ShowDialog()
+        ' OK prints the pages of the preview on the printer chosen here.
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            printregel = 0
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocument1.PrintController = New Printing.StandardPrintController
+            PrintDocument1.Print()
+        End If
 
     End Sub
 End Class

@@ -2,8 +2,15 @@ Option Compare Text
 
 Public Class ToonDeelnemersScoreLijsten
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Pagina()
+        PrintPreviewDialogDeelnemers.Document = PrintDocumentDeelnemers
+        PrintPreviewDialogDeelnemers.ShowDialog()
+    End Sub
+
+    ''' <summary>The first grid row, orientation and margins, for the preview and the print.</summary>
+    Private Sub Pagina()
         ' printregel is the row cursor shared across PrintPage calls. Start it at 0 so a preview
-        ' closed halfway does not make the next one begin in the middle of the grid.
+        ' or print stopped halfway does not make the next one begin in the middle of the grid.
         printregel = 0
         ' These page settings are applied on every click, so they replace the orientation and the
         ' left and top margins chosen in Page Setup. Margins are in hundredths of an inch: 20 is
@@ -11,8 +18,6 @@ Public Class ToonDeelnemersScoreLijsten
         PrintDocumentDeelnemers.DefaultPageSettings.Landscape = True
         PrintDocumentDeelnemers.DefaultPageSettings.Margins.Left = 20
         PrintDocumentDeelnemers.DefaultPageSettings.Margins.Top = 30
-        PrintPreviewDialogDeelnemers.Document = PrintDocumentDeelnemers
-        PrintPreviewDialogDeelnemers.ShowDialog()
     End Sub
     ''' <summary>
     ''' Scales an image into a box and returns a new Bitmap owned by the caller. With
@@ -47,6 +52,9 @@ Public Class ToonDeelnemersScoreLijsten
     ''' printregel until the page is full.
     ''' </summary>
     Private Sub PrintDocumentDeelnemers_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentDeelnemers.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         Dim dgv As DataGridView = Me.DataGridView1
         ' LineLimit shows only whole lines inside a cell box, and EllipsisCharacter cuts longer
         ' text with an ellipsis. LineAlignment Center puts the text in the vertical middle of the
@@ -125,9 +133,8 @@ Public Class ToonDeelnemersScoreLijsten
             End If
 
         End While
-        ' Reset after the last row because the preview's own print button runs PrintPage again
-        ' without going through Button7_Click. Without this reset, that second run would start
-        ' past the end and print only the headings.
+        ' Reset after the last row, so a print started without Pagina does not start past the
+        ' end and print only the headings.
         printregel = 0
         dgv = Nothing
     End Sub
@@ -137,7 +144,13 @@ Public Class ToonDeelnemersScoreLijsten
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         PrintDialogDeelnemers.Document = PrintDocumentDeelnemers
-        PrintDialogDeelnemers.ShowDialog()
+        ' OK prints the pages of the preview on the printer chosen here.
+        If PrintDialogDeelnemers.ShowDialog() = DialogResult.OK Then
+            Pagina()
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocumentDeelnemers.PrintController = New Printing.StandardPrintController
+            PrintDocumentDeelnemers.Print()
+        End If
     End Sub
     Private Sub Lijst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lijst1.Click
         DataGridView1.Rows.Clear()

@@ -19,6 +19,9 @@ Public Class Verloting
     End Sub
 
     Private Sub PrintDocumentwinnaar_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentwinnaar.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         Dim formatstring As New StringFormat(StringFormatFlags.LineLimit)
         Dim ypos As Single = e.MarginBounds.Top
         Dim xpos As Single = e.MarginBounds.Left
@@ -155,7 +158,14 @@ Public Class Verloting
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PrintDialogwinnaar.Document = PrintDocumentwinnaar
-        PrintDialogwinnaar.ShowDialog()
+        ' OK prints the pages of the preview on the printer chosen here.
+        If PrintDialogwinnaar.ShowDialog() = DialogResult.OK Then
+            printregel = 0
+            tempsingle1 = 1
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocumentwinnaar.PrintController = New Printing.StandardPrintController
+            PrintDocumentwinnaar.Print()
+        End If
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click

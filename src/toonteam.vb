@@ -801,6 +801,9 @@ Public Class ToonTeam
     ''' printregel on until the bottom margin is reached.
     ''' </summary>
     Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument.PrintPage
+        ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.ScaleTransform(0.72, 0.72)
         Dim grid As DataGridView = DirectCast(DataGridViewTeams, DataGridView)
         Dim webcontroller1 As Image
         ' Format the cell text.
@@ -912,8 +915,16 @@ Public Class ToonTeam
 
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' The preview renders the pages, and printing from it runs PrintPage again. Both runs
-        ' start from row 0 because of this reset and the one at the end of PrintPage.
+        Pagina()
+        PrintPreviewDialog.Document = PrintDocument
+        PrintPreviewDialog.ShowDialog()
+
+    End Sub
+
+    ''' <summary>The first grid row, orientation and margins, for the preview and the print.</summary>
+    Private Sub Pagina()
+        ' The preview and the print both start from row 0 because of this reset and the one at the
+        ' end of PrintPage.
         printregel = 0
         ' Landscape and the left and top margins (in hundredths of an inch) are set again on every
         ' click, so choices for these made in page setup are overridden. Other page setup choices
@@ -921,9 +932,6 @@ Public Class ToonTeam
         PrintDocument.DefaultPageSettings.Landscape = True
         PrintDocument.DefaultPageSettings.Margins.Left = 20
         PrintDocument.DefaultPageSettings.Margins.Top = 30
-        PrintPreviewDialog.Document = PrintDocument
-        PrintPreviewDialog.ShowDialog()
-
     End Sub
 
     Private Sub ToonTeam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -964,10 +972,15 @@ Public Class ToonTeam
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        ' The printer picked here is stored in PrintDocument.PrinterSettings, so the preview and
-        ' its print button use it.
+        ' The printer picked here is stored in PrintDocument.PrinterSettings; OK prints the pages
+        ' of the preview on it.
         PrintDialog.Document = PrintDocument
-        PrintDialog.ShowDialog()
+        If PrintDialog.ShowDialog() = DialogResult.OK Then
+            Pagina()
+            ' Mono leaves its own controller after OK, with which a later preview prints again.
+            PrintDocument.PrintController = New Printing.StandardPrintController
+            PrintDocument.Print()
+        End If
     End Sub
 
 End Class

@@ -20,6 +20,11 @@ Public Class AfdrukTests
             End If
         Next
         Assert.Equal(1, Ui.Voorbeeld(kaartjes.Button7, kaartjes.PrintDocument1))
+        ' Printed, each card holds its teams' members.
+        Dim tekst = Ui.Afdruk(kaartjes.Button8)
+        For Each rij As DataGridViewRow In rijen
+            Assert.All((CStr(rij.Cells(2).Value) & vbCrLf & CStr(rij.Cells(5).Value)).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries), Sub(lid) Assert.Contains(lid, tekst))
+        Next
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub
@@ -38,6 +43,9 @@ Public Class AfdrukTests
         Assert.Equal({"Jan", "Piet", "Kees", ""}, Enumerable.Range(0, 4).Select(Function(i) CStr(rijen(i).Cells(1).Value)))
         Assert.Equal(40, rijen(39).Cells(0).Value)
         Assert.Equal(2, Ui.Voorbeeld(lijst.Button7, lijst.PrintDocument1))
+        Dim tekst = Ui.Afdruk(lijst.Button8)
+        Assert.Matches("(?m)^1 +Jan\s+^2 +Piet\s+^3 +Kees\s+^4$", tekst)
+        Assert.Matches("(?m)^40$", tekst)
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub

@@ -125,6 +125,8 @@ Public Class SchermTests
         Ui.Klik(scherm.Button6)
         Assert.Equal(Ids(""), Kolom(scherm.DataGridViewDeelnemers, 0))
         Assert.Equal(1, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocument1))
+        Dim tekst = Ui.Afdruk(scherm.Button8)
+        Assert.All(Enumerable.Range(1, 9), Sub(s) Assert.Matches("(?m)^" & deel.hoofdschema(1, s) & " +" & deel.hoofdschema(2, s) & "$", tekst))
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub
@@ -145,6 +147,8 @@ Public Class SchermTests
             Assert.Equal(teams(t).Skip(1).Take(3).Select(Function(x) x & ""), Enumerable.Range(16, 3).Select(Function(c) CStr(rijen(t).Cells(c).Value) & ""))
         Next
         Assert.True(Ui.Voorbeeld(scherm.Button7, scherm.PrintDocument) >= 1)
+        Dim tekst = Ui.Afdruk(scherm.Button8)
+        Assert.All(MaakTeamsTests.Teams(1), Sub(t) Assert.Matches("(?m)^" & t(0) & " +" & String.Join(" +", MaakTeamsTests.Leden(t)) & " ", tekst))
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub
@@ -178,6 +182,10 @@ Public Class SchermTests
         scherm.CheckBaan.Checked = False
         Assert.Equal("", scherm.DataGridViewSchema.Rows(0).Cells(0).Value)
         Assert.Equal(1, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocumentSchema))
+        Dim tekst = Ui.Afdruk(scherm.Button8)
+        For Each rij As DataGridViewRow In scherm.DataGridViewSchema.Rows
+            Assert.All((CStr(rij.Cells(1).Value) & vbCrLf & CStr(rij.Cells(2).Value)).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries), Sub(naam) Assert.Contains(naam, tekst))
+        Next
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub
@@ -209,6 +217,8 @@ Public Class SchermTests
         Assert.Equal(8, winnaars.Distinct().Count())
         Assert.All(winnaars, Sub(w) Assert.Matches("^A-naam \d \(A\d\)$", w))
         Assert.Equal(1, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocumentwinnaar))
+        Dim tekst = Ui.Afdruk(scherm.Button1)
+        Assert.All(winnaars, Sub(w) Assert.Contains(w, tekst))
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub

@@ -182,6 +182,7 @@ Public Class ScoreTests
         Ui.Klik(stand.Lijst1)
         Assert.Equal({"A4", "A3", "A2", "A1"}, Enumerable.Range(0, 4).Select(Function(i) CStr(stand.DataGridView1.Rows(i).Cells(0).Value)))
         Assert.Equal(1, Ui.Voorbeeld(stand.Button7, stand.PrintDocumentDeelnemers))
+        Assert.Matches("(?m)^A4 +A-naam 4 +0 +-5\s+^A3 +A-naam 3 +1 +3\s+^A2 +A-naam 2 +1 +12\s+^A1 +A-naam 1 +2 +10$", Ui.Afdruk(stand.Button8))
         Assert.Empty(Ui.Fouten)
         menu.Close()
     End Sub

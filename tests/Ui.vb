@@ -51,6 +51,9 @@ Public Module Ui
             If veld IsNot Nothing Then
                 Berichten.Add(CStr(veld.GetValue(f)))
                 f.DialogResult = If(antwoorden.Count > 0, antwoorden.Dequeue(), DialogResult.OK)
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Text = "Print" AndAlso f.Visible Then
+                ' The print dialog is answered with its OK button, as a user does.
+                f.AcceptButton.PerformClick()
             ElseIf TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
                 ' A preview is closed once its control holds the pages it drew.
                 Dim voorbeeld = DirectCast(f, PrintPreviewDialog).PrintPreviewControl
@@ -78,6 +81,24 @@ Public Module Ui
         Klik(knop)
         RemoveHandler document.PrintPage, teller
         Return paginas
+    End Function
+
+    ''' <summary>Runs a print button, OK in its dialog, and returns the text of the PDF that the cups-pdf printer writes.</summary>
+    Public Function Afdruk(ByVal knop As Button) As String
+        Dim map = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim begin = DateTime.Now
+        Klik(knop)
+        For poging = 1 To 300
+            Threading.Thread.Sleep(100)
+            Dim pdf = If(Directory.Exists(map), New DirectoryInfo(map).GetFiles("*.pdf").FirstOrDefault(Function(b) b.LastWriteTime >= begin), Nothing)
+            If pdf IsNot Nothing AndAlso File.ReadAllText(pdf.FullName).TrimEnd().EndsWith("%%EOF") Then
+                Dim lezer = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim tekst = lezer.StandardOutput.ReadToEnd()
+                lezer.WaitForExit()
+                Return tekst
+            End If
+        Next
+        Throw New TimeoutException("No PDF printed in " & map)
     End Function
 
     Public Sub Toon(ByVal scherm As Form)
