@@ -12,6 +12,9 @@ Public Module Ui
 
     ''' <summary>A new working folder with the install file, loaded through the main menu.</summary>
     Public Function Start() As CompetitieMenu
+        ' The previous test's garbage is finalized here, while no form is at work (see tests.runsettings).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim map As String = Path.Combine(Path.GetTempPath(), "petanque-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(map)
         Environment.CurrentDirectory = map
