@@ -148,21 +148,21 @@ Partial Public Class InvoerScherm
             ' The file lines must be read in the order they were saved: description, name, game,
             ' mixing, ComboBox4, number of matches, ComboboxAfwijk, ComboBox2. An empty selection
             ' reads nothing.
-            Dim myFile As StreamReader = File.OpenText(datapad & "/" & ComboBox3.Text)
-            TextBox1.Text = myFile.ReadLine    ' omschrijving
-            ComboBoxNaam.Text = myFile.ReadLine
-            ComboBoxSpel.Text = myFile.ReadLine
-            ComboBoxMixen.Text = myFile.ReadLine
-            ComboBox4.Text = myFile.ReadLine
-            ' The line is converted implicitly; text that is not a number, or lies outside the
-            ' TrackBar's Minimum to Maximum, throws here. The label and wedstrijden are copied
-            ' from the TrackBar so all three agree.
-            TrackBarWedstrijden.Value = myFile.ReadLine
-            AantalWedstrijden.Text = TrackBarWedstrijden.Value
-            wedstrijden = TrackBarWedstrijden.Value
-            ComboboxAfwijk.Text = myFile.ReadLine
-            ComboBox2.Text = myFile.ReadLine
-            myFile.Close()
+            Using myFile As StreamReader = File.OpenText(datapad & "/" & ComboBox3.Text)
+                TextBox1.Text = myFile.ReadLine    ' omschrijving
+                ComboBoxNaam.Text = myFile.ReadLine
+                ComboBoxSpel.Text = myFile.ReadLine
+                ComboBoxMixen.Text = myFile.ReadLine
+                ComboBox4.Text = myFile.ReadLine
+                ' The line is converted implicitly; text that is not a number, or lies outside the
+                ' TrackBar's Minimum to Maximum, throws here. The label and wedstrijden are copied
+                ' from the TrackBar so all three agree.
+                TrackBarWedstrijden.Value = myFile.ReadLine
+                AantalWedstrijden.Text = TrackBarWedstrijden.Value
+                wedstrijden = TrackBarWedstrijden.Value
+                ComboboxAfwijk.Text = myFile.ReadLine
+                ComboBox2.Text = myFile.ReadLine
+            End Using
         End If
 
     End Sub

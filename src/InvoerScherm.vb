@@ -143,6 +143,7 @@ Partial Public Class InvoerScherm
             CheckedListBox1.Items.Add(textline)
             textline = objFile.ReadLine
         End While
+        objFile.Close()
     End Sub
     Private Sub TussenbuttonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TussenbuttonAdd.Click
         Dim item As Object

@@ -436,7 +436,7 @@ Public Class Scores
             ' Setting Checked fires that button's CheckedChanged handler, which calls this method
             ' again.
             RadioButtonSoortInvoer2.Checked = True
-            soort = 2
+            soort = 1
         End If
 
         If RadioButtonZoekbox1.Checked Then rond = 20
@@ -941,8 +941,8 @@ Public Class Scores
 
         End If
         If CheckBox1.Checked Then
-            If nu < 0 Then nu = 0 : Teamteamscore.Text = 0 : teamspeler1score.Text = 0 : Teamspeler2score.Text = 0 : Teamspeler3score.Text = 0
-            If te < 0 Then te = 0 : tegenteamscore.Text = 0 : tegenspeler1score.Text = 0 : tegenspeler2score.Text = 0 : tegenspeler3score.Text = 0
+            If nu - te < 0 Then nu = 0 : Teamteamscore.Text = 0 : teamspeler1score.Text = 0 : Teamspeler2score.Text = 0 : Teamspeler3score.Text = 0
+            If te - nu < 0 Then te = 0 : tegenteamscore.Text = 0 : tegenspeler1score.Text = 0 : tegenspeler2score.Text = 0 : tegenspeler3score.Text = 0
         End If
 
 

@@ -89,6 +89,8 @@ Public Class Speelschema
             ' The headings keep their place 80 units right of the margin either way.
             Dim thumb As Image = ResizeImage(imp, New Size(60, 60))
             If illegaal = False Then e.Graphics.DrawImage(thumb, xPos, yPos)
+            thumb.Dispose()
+            imp.Dispose()
             Dim tempcx As Single
             tempcx = xPos + 80
             e.Graphics.DrawString(koptekst, New Font("Arial", 11, FontStyle.Regular), Brushes.Black, tempcx, _
@@ -139,7 +141,7 @@ Public Class Speelschema
                 printregel += 1
                 ' After moving down by this row's height, this checks whether one more row of the
                 ' same height still fits; the page break assumes the next row is no taller.
-                If yPos + h > e.MarginBounds.Bottom Then
+                If yPos + h > e.MarginBounds.Bottom And printregel < .RowCount Then
                     e.HasMorePages = True
                     Exit Sub
                 End If

@@ -203,6 +203,8 @@ Public Class Teamlijsten
             If illegaal = False Then
                 e.Graphics.DrawImage(imgcopy, leftMargin, topMargin)
             End If
+            imgcopy.Dispose()
+            logim.Dispose()
             e.Graphics.DrawString(koptekst, New Font("Arial", 11, FontStyle.Bold), Brushes.Black, leftmargin1, topMargin)
             topMargin = topMargin + 25
             e.Graphics.DrawString(koptekst1, New Font("Arial", 11, FontStyle.Bold), Brushes.Black, leftmargin1, topMargin)
@@ -253,7 +255,7 @@ Public Class Teamlijsten
 
                 ' This assumes the next row is as high as the one just drawn and breaks the page
                 ' before it would cross the bottom margin.
-                If topMargin + rowHeight > e.MarginBounds.Bottom Then
+                If topMargin + rowHeight > e.MarginBounds.Bottom And printregel < .RowCount Then
                     e.HasMorePages = True
 
                     Return

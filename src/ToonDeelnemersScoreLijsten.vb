@@ -77,6 +77,8 @@ Public Class ToonDeelnemersScoreLijsten
         If illegaal = False Then
             e.Graphics.DrawImage(logooutput, CSng(curY), CSng(curX))
         End If
+        logooutput.Dispose()
+        pageGraphic.Dispose()
         Dim startx As Single = curY + 80
 
         ' Three heading lines at 25, 25 and 20 units apart, so the column headers start 70 units
@@ -127,7 +129,7 @@ Public Class ToonDeelnemersScoreLijsten
             ' that height would cross the bottom margin, the page ends here. printregel already
             ' points at the next row, so the following PrintPage call resumes there and draws the
             ' logo, headings and column headers again.
-            If curX + rowHeight > e.MarginBounds.Bottom Then
+            If curX + rowHeight > e.MarginBounds.Bottom And printregel < dgv.RowCount Then
                 e.HasMorePages = True
                 Exit Sub
             End If

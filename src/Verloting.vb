@@ -43,6 +43,8 @@ Public Class Verloting
         If illegaal = False Then
             e.Graphics.DrawImage(img, xpos, ypos)
         End If
+        img.Dispose()
+        image1.Dispose()
         ' The leading spaces push the heading to the right of the logo drawn at the same corner.
         e.Graphics.DrawString("               " + koptekst, New Font("Arial", 10, FontStyle.Bold), Brushes.Black, _
                 e.MarginBounds.Left, ypos)
@@ -65,7 +67,8 @@ Public Class Verloting
         langte = 0
         ypos += langte
         scale = 1
-        teller = 0
+        ' A new page goes on at the first winner not yet printed.
+        teller = printregel
         ' Each winner line ends with vbCrLf, so the last line is empty and stops the loop.
         While teller <= Winnerlijst.Lines.GetUpperBound(0) AndAlso Winnerlijst.Lines(teller) <> vbNullString
             xpos = e.MarginBounds.Left

@@ -52,10 +52,10 @@ Public Class Wijzigknoppen
                 MsgBox("Vul eerst een naam in voor de nieuwe voorkeursinfo")
             Else
                 'testen of er wel een .hfd is
-                Dim testen As String = Microsoft.VisualBasic.Right(TextBox3.Text, 3)
-                ' Option Compare Text makes this case-insensitive, so "HFD" also counts.
+                Dim testen As String = Microsoft.VisualBasic.Right(TextBox3.Text, 4)
+                ' Option Compare Text makes this case-insensitive, so ".HFD" also counts.
                 ' "toernooi" is saved as "toernooi.hfd".
-                If testen <> "hfd" Then
+                If testen <> ".hfd" Then
                     TextBox3.Text = TextBox3.Text & ".hfd"
                 End If
                 'De gegevens wegschrijven
@@ -101,22 +101,22 @@ Public Class Wijzigknoppen
         ' changed.
         TextBox3.Text = ComboBox1.Text
         If bestand <> Nothing Then
-            Dim file As System.IO.StreamReader = System.IO.File.OpenText(datapad & "/" & bestand)
-            ' Lines are read in the same order Button2_Click writes them. Keep both lists in step
-            ' when adding or moving a setting.
-            TextBox1.Text = file.ReadLine
-            ComboBoxNaam.Text = file.ReadLine
-            ComboBoxSpel.Text = file.ReadLine
-            ComboBoxMixen.Text = file.ReadLine
-            ComboBox4.Text = file.ReadLine
-            ' Implicit string-to-integer conversion. The sixth line must hold a whole number from
-            ' 1 to 6, the TrackBar range, or this assignment throws.
-            TrackBarWedstrijden.Value = file.ReadLine
-            AantalWedstrijden.Text = (TrackBarWedstrijden.Value)
-            wedstrijden = TrackBarWedstrijden.Value
-            ComboboxAfwijk.Text = file.ReadLine
-            ComboBox2.Text = file.ReadLine
-            file.Close()
+            Using file As System.IO.StreamReader = System.IO.File.OpenText(datapad & "/" & bestand)
+                ' Lines are read in the same order Button2_Click writes them. Keep both lists in step
+                ' when adding or moving a setting.
+                TextBox1.Text = file.ReadLine
+                ComboBoxNaam.Text = file.ReadLine
+                ComboBoxSpel.Text = file.ReadLine
+                ComboBoxMixen.Text = file.ReadLine
+                ComboBox4.Text = file.ReadLine
+                ' Implicit string-to-integer conversion. The sixth line must hold a whole number from
+                ' 1 to 6, the TrackBar range, or this assignment throws.
+                TrackBarWedstrijden.Value = file.ReadLine
+                AantalWedstrijden.Text = (TrackBarWedstrijden.Value)
+                wedstrijden = TrackBarWedstrijden.Value
+                ComboboxAfwijk.Text = file.ReadLine
+                ComboBox2.Text = file.ReadLine
+            End Using
         Else
             MsgBox("Kies eerst een bestand", , "Foutmelding")
         End If

@@ -819,9 +819,11 @@ Public Class ToonTeam
         cell_format.Trimming = StringTrimming.EllipsisCharacter 'invoegen logo
         ' The logo file is read on every page. Image.FromFile throws if it is missing under
         ' datapad, even when illegaal keeps it from being drawn.
-        webcontroller1 = Image.FromFile(datapad & "/logo.jpg")
-        webcontroller1 = ResizeImage(webcontroller1, New Size(60, 60), True)
+        Dim logo As Image = Image.FromFile(datapad & "/logo.jpg")
+        webcontroller1 = ResizeImage(logo, New Size(60, 60), True)
+        logo.Dispose()
         If Not illegaal Then e.Graphics.DrawImage(webcontroller1, left, x)
+        webcontroller1.Dispose()
         ' Text starts 80 units right of the margin: 60 for the logo plus a 20-unit gap, so the
         ' header text never overlaps it.
         Dim leftx As Single = left + 80
@@ -900,7 +902,7 @@ Public Class ToonTeam
             ' bottom margin.
             printregel += 1
             ' Stop as soon as we are at/near the bottom of the margins.
-            If (x + wid) > e.MarginBounds.Bottom _
+            If (x + wid) > e.MarginBounds.Bottom And printregel < grid.RowCount _
             Then
                 ' HasMorePages makes the framework call this handler again for another page. Exit
                 ' Sub skips the reset below, so printregel carries over to that call.

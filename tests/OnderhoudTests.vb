@@ -13,6 +13,11 @@ Public Class OnderhoudTests
         Assert.Contains("leden.lst", scherm.ComboBoxLijst.Items.Cast(Of String))
         scherm.ComboBoxLijst.SelectedItem = "leden.lst"
         Assert.Equal({"Jan", "Kees", "Piet"}, scherm.CheckedListBox1.Items.Cast(Of String).OrderBy(Function(n) n))
+        ' Once read there, the list can be saved again.
+        lijsten.ComboBox1.SelectedItem = "leden.lst"
+        lijsten.TextBox1.Text &= vbCrLf & "Joke"
+        Ui.Klik(lijsten.Button2)
+        Assert.EndsWith("Joke", File.ReadAllText(deel.datapad & "/leden.lst"))
         ' Deleting asks first; No keeps the list.
         lijsten.ComboBox1.SelectedItem = "leden.lst"
         Ui.Antwoord(DialogResult.No)

@@ -86,6 +86,12 @@ Public Class SchermTests
         Ui.Toon(wijzig)
         wijzig.ComboBox1.SelectedItem = "avond.hfd"
         Assert.Equal({"Clubavond", "Doublette", "5"}, {wijzig.TextBox1.Text, wijzig.ComboBoxSpel.Text, wijzig.AantalWedstrijden.Text})
+        ' The name typed again without ".hfd" asks first; No keeps the saved file.
+        wijzig.TextBox1.Text = "Anders"
+        wijzig.TextBox3.Text = "avond"
+        Ui.Antwoord(DialogResult.No)
+        Ui.Klik(wijzig.Button2)
+        Assert.Equal("Wilt u de bestaande voorkeursinfo vervangen?", Ui.Berichten.Last())
         Dim scherm As New InvoerScherm
         Ui.Toon(scherm)
         scherm.ComboBox3.SelectedItem = "avond.hfd"
@@ -208,15 +214,16 @@ Public Class SchermTests
     <Fact>
     Public Sub VerlotingDrawsDistinctWinners()
         Dim menu = Ui.Start()
-        MaakTeamsTests.Maak("Loting", {"A:8"}, "Doublette", "Naam", "Willekeurig mixen", False, "Ja", "Alles willekeurig mixen", 1)
+        MaakTeamsTests.Maak("Loting", {"A:40"}, "Doublette", "Naam", "Willekeurig mixen", False, "Ja", "Alles willekeurig mixen", 1)
         Dim scherm As New Verloting
         Ui.Toon(scherm)
-        scherm.NumericUpDown1.Value = 8
+        scherm.NumericUpDown1.Value = 40
         Ui.Klik(scherm.Button8)
         Dim winnaars = scherm.Winnerlijst.Lines.Where(Function(l) l <> "").ToList()
-        Assert.Equal(8, winnaars.Distinct().Count())
-        Assert.All(winnaars, Sub(w) Assert.Matches("^A-naam \d \(A\d\)$", w))
-        Assert.Equal(1, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocumentwinnaar))
+        Assert.Equal(40, winnaars.Distinct().Count())
+        Assert.All(winnaars, Sub(w) Assert.Matches("^A-naam \d+ \(A\d+\)$", w))
+        ' The second page goes on after the winners of the first.
+        Assert.Equal(2, Ui.Voorbeeld(scherm.Button7, scherm.PrintDocumentwinnaar))
         Dim tekst = Ui.Afdruk(scherm.Button1)
         Assert.All(winnaars, Sub(w) Assert.Contains(w, tekst))
         Assert.Empty(Ui.Fouten)

@@ -98,6 +98,7 @@ Public Class ScoreTests
         scores.RadioButtonZoekbox3.Checked = True
         scores.ComboBox7.SelectedItem = team
         Assert.Equal(" 8", scores.Teamteamscore.Text)
+        Assert.Equal("0", scores.tegenteamscore.Text)
         Voer(scores, deel.schema1(1, 2), "13", "15")
         Assert.Empty(Ui.Berichten.Where(Function(b) b.StartsWith("De volgende fouten")))
         Assert.Equal(" 2", deel.hoofdschema(70, Spelers(deel.schema1(2, 2), 1)(0)))

@@ -79,7 +79,11 @@ Public Module Ui
     ''' <summary>Runs a print preview button and counts the pages its document draws.</summary>
     Public Function Voorbeeld(ByVal knop As Button, ByVal document As Drawing.Printing.PrintDocument) As Integer
         Dim paginas As Integer = 0
-        Dim teller As Drawing.Printing.PrintPageEventHandler = Sub(s, e) paginas += 1
+        ' A document that never ends is stopped, so its test fails instead of hanging.
+        Dim teller As Drawing.Printing.PrintPageEventHandler = Sub(s, e)
+                                                                   paginas += 1
+                                                                   e.Cancel = paginas > 50
+                                                               End Sub
         AddHandler document.PrintPage, teller
         Klik(knop)
         RemoveHandler document.PrintPage, teller
