@@ -217,16 +217,13 @@ Public Class CompetitieMenu
         wijzignm.Show()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name this handles loting.Click. Button12 is handled by Button12_Click_1.
-    ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loting.Click
+    Private Sub loting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loting.Click
         Dim Verloting As New Verloting
         Verloting.Show()
 
     End Sub
 
-    Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim nieuws As New Whatnew
         nieuws.Show()
     End Sub

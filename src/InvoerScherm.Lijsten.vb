@@ -141,7 +141,7 @@ Partial Public Class InvoerScherm
         Next i
     End Sub
 
-    Private Sub ComboBox3_textChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
+    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         ' gegevens invullen als de gebruiker een deelnemerslijst kiest
 
         If ComboBox3.Text <> Nothing Then
@@ -175,15 +175,14 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
-            ' MsgBox returns 6 for Yes; an empty input box skips the question and is treated as
-            ' Yes, so typed text is only replaced after asking. Button13 to Button17 repeat this
-            ' for lists 2 to 6.
+            ' An empty input box skips the question and is treated as Yes, so typed text is only
+            ' replaced after asking. Button13 to Button17 repeat this for lists 2 to 6.
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()             'invoerbox wissen
 
             For j = 0 To DeelnemersLijst1.Items.Count - 1
@@ -210,12 +209,12 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()             'invoerbox wissen
 
             For j = 0 To Deelnemerslijst2.Items.Count - 1  ' aan lijsttekst toekennen
@@ -238,12 +237,12 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()
             For j = 0 To Deelnemerslijst3.Items.Count - 1
                 teruglees1 = CType(Deelnemerslijst3.Items(j), String)
@@ -263,12 +262,12 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()             ' invoerbox wissen
 
             For j = 0 To Deelnemerslijst4.Items.Count - 1
@@ -289,12 +288,12 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()             ' invoerbox wissen
 
             For j = 0 To Deelnemerslijst5.Items.Count - 1
@@ -314,12 +313,12 @@ Partial Public Class InvoerScherm
         dialoogve = 0
 
         If Tussenlijst.Lines.Count = 0 Then
-            dialoogve = 6
+            dialoogve = vbYes
         Else
             dialoogve = MsgBox("Wilt u de gegevens in de invoerbox wissen?", MsgBoxStyle.YesNo, "Waarschuwing")
         End If
 
-        If dialoogve = 6 Then
+        If dialoogve = vbYes Then
             Tussenlijst.Clear()             'invoerbox wissen
 
             For j = 0 To Deelnemerslijst6.Items.Count - 1

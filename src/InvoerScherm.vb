@@ -5,7 +5,7 @@ Partial Public Class InvoerScherm
 
     Private WithEvents LabelSpel As System.Windows.Forms.Label
    
-    Private Sub Label6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AantalWedstrijden.Click
+    Private Sub AantalWedstrijden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AantalWedstrijden.Click
 
 
         ' Clicking the label re-reads the trackbar, so the label and wedstrijden match even if no

@@ -44,8 +44,7 @@ Public Class Wijzigknoppen
         Next
         If toev = False Then
             gevonden = MsgBox("Wilt u de bestaande voorkeursinfo vervangen?", MsgBoxStyle.YesNo, "Bestand bestaat al !")
-            ' 6 is the value MsgBox returns for Yes.
-            If gevonden = 6 Then toev = True
+            If gevonden = vbYes Then toev = True
         End If
         If toev = True Then
             If TextBox3.Text = "" Then
@@ -91,10 +90,7 @@ Public Class Wijzigknoppen
         Next
     End Sub
 
-    ''' <summary>
-    ''' Although named textChanged, this runs on SelectedIndexChanged.
-    ''' </summary>
-    Private Sub ComboBox1_textChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         'uitlezen van de systeeminfo
         Dim bestand As String = ComboBox1.Text
         ' Copying the chosen name means saving again overwrites the loaded file unless the name is
