@@ -509,10 +509,9 @@ Partial Public Class InvoerScherm
     ''' leaves the box empty.
     ''' </summary>
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
-        Dim teller, num As Decimal
-        num = NumericUpDown1.Value
+        Dim teller As Decimal
         Tussenlijst.Text = Nothing
-        For teller = 1 To num
+        For teller = 1 To NumericUpDown1.Value
             Tussenlijst.Text = Tussenlijst.Text & ("sp-" & Str(teller) & vbCrLf)
         Next
 

@@ -8,7 +8,6 @@ Partial Public Class InvoerScherm
     ''' </summary>
     Public Sub SchuifLijstenOp()
         'doet de onderste lijsten omhoog
-        Dim oudeNaamTekst As String
         Dim index As Integer
         ' Each step searches from list 6 upward, so the lowest filled list moves, not the nearest
         ' one. Example: with only lists 2 and 5 filled, list 1 receives the items of list 5, and
@@ -21,7 +20,6 @@ Partial Public Class InvoerScherm
                     DeelnemersLijst1.Items.Add(Deelnemerslijst6.Items(index - 1))
                 Next index
                 ' The title moves with the items, so a list name stays with its participants.
-                oudeNaamTekst = LijstNaam6.Text
                 LijstNaam1.Text = LijstNaam6.Text
                 LijstNaam6.Text = Nothing
                 ' Cleared only after the copy loop has finished, because clearing first would lose
@@ -36,7 +34,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst5.Items.Count
                     DeelnemersLijst1.Items.Add(Deelnemerslijst5.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam5.Text
                 LijstNaam1.Text = LijstNaam5.Text
                 LijstNaam5.Text = Nothing
                 Deelnemerslijst5.Items.Clear()
@@ -46,7 +43,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst4.Items.Count
                     DeelnemersLijst1.Items.Add(Deelnemerslijst4.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam4.Text
                 LijstNaam1.Text = LijstNaam4.Text
                 LijstNaam4.Text = Nothing
                 Deelnemerslijst4.Items.Clear()
@@ -56,7 +52,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst3.Items.Count
                     DeelnemersLijst1.Items.Add(Deelnemerslijst3.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam3.Text
                 LijstNaam1.Text = LijstNaam3.Text
                 LijstNaam3.Text = Nothing
                 Deelnemerslijst3.Items.Clear()
@@ -66,7 +61,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst2.Items.Count
                     DeelnemersLijst1.Items.Add(Deelnemerslijst2.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam2.Text
                 LijstNaam1.Text = LijstNaam2.Text
                 LijstNaam2.Text = Nothing
                 Deelnemerslijst2.Items.Clear()
@@ -83,7 +77,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst6.Items.Count
                     Deelnemerslijst2.Items.Add(Deelnemerslijst6.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam6.Text
                 LijstNaam2.Text = LijstNaam6.Text
                 LijstNaam6.Text = Nothing
                 Deelnemerslijst6.Items.Clear()
@@ -93,7 +86,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst5.Items.Count
                     Deelnemerslijst2.Items.Add(Deelnemerslijst5.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam5.Text
                 LijstNaam2.Text = LijstNaam5.Text
                 LijstNaam5.Text = Nothing
                 Deelnemerslijst5.Items.Clear()
@@ -103,7 +95,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst4.Items.Count
                     Deelnemerslijst2.Items.Add(Deelnemerslijst4.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam4.Text
                 LijstNaam2.Text = LijstNaam4.Text
                 LijstNaam4.Text = Nothing
                 Deelnemerslijst4.Items.Clear()
@@ -113,7 +104,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst3.Items.Count
                     Deelnemerslijst2.Items.Add(Deelnemerslijst3.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam3.Text
                 LijstNaam2.Text = LijstNaam3.Text
                 LijstNaam3.Text = Nothing
                 Deelnemerslijst3.Items.Clear()
@@ -128,7 +118,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst6.Items.Count
                     Deelnemerslijst3.Items.Add(Deelnemerslijst6.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam6.Text
                 LijstNaam3.Text = LijstNaam6.Text
                 LijstNaam6.Text = Nothing
                 Deelnemerslijst6.Items.Clear()
@@ -138,7 +127,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst5.Items.Count
                     Deelnemerslijst3.Items.Add(Deelnemerslijst5.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam5.Text
                 LijstNaam3.Text = LijstNaam5.Text
                 LijstNaam5.Text = Nothing
                 Deelnemerslijst5.Items.Clear()
@@ -148,7 +136,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst4.Items.Count
                     Deelnemerslijst3.Items.Add(Deelnemerslijst4.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam4.Text
                 LijstNaam3.Text = LijstNaam4.Text
                 LijstNaam4.Text = Nothing
                 Deelnemerslijst4.Items.Clear()
@@ -161,7 +148,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst6.Items.Count
                     Deelnemerslijst4.Items.Add(Deelnemerslijst6.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam6.Text
                 LijstNaam4.Text = LijstNaam6.Text
                 LijstNaam6.Text = Nothing
                 Deelnemerslijst6.Items.Clear()
@@ -171,7 +157,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst5.Items.Count
                     Deelnemerslijst4.Items.Add(Deelnemerslijst5.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam5.Text
                 LijstNaam4.Text = LijstNaam5.Text
                 LijstNaam5.Text = Nothing
                 Deelnemerslijst5.Items.Clear()
@@ -185,7 +170,6 @@ Partial Public Class InvoerScherm
                 For index = 1 To Deelnemerslijst6.Items.Count
                     Deelnemerslijst5.Items.Add(Deelnemerslijst6.Items(index - 1))
                 Next index
-                oudeNaamTekst = LijstNaam6.Text
                 LijstNaam5.Text = LijstNaam6.Text
                 LijstNaam6.Text = Nothing
                 Deelnemerslijst6.Items.Clear()

@@ -804,15 +804,15 @@ Public Class ToonTeam
         ' Hundredths of an inch on Mono's printer too, where text would land 100/72 off or be lost.
         e.Graphics.PageUnit = GraphicsUnit.Point
         e.Graphics.ScaleTransform(0.72, 0.72)
-        Dim grid As DataGridView = DirectCast(DataGridViewTeams, DataGridView)
-        Dim webcontroller1 As Image
+        Dim grid As DataGridView = DataGridViewTeams
+        Dim imgcopy As Image
         ' Format the cell text.
         Dim cell_format As New StringFormat(StringFormatFlags.LineLimit)
-        ' x is the vertical position on the page, despite its name. It is in hundredths of an
-        ' inch, the unit print Graphics and MarginBounds use by default.
-        Dim x As Single = e.MarginBounds.Top
+        ' top is the vertical position on the page, in hundredths of an inch, the unit print
+        ' Graphics and MarginBounds use by default.
+        Dim top As Single = e.MarginBounds.Top
         Dim left As Single = e.MarginBounds.Left
-        Dim wid As Single = 0
+        Dim rowHeight As Single = 0
         cell_format.LineAlignment = StringAlignment.Center
         ' LineLimit shows only whole lines that fit the rectangle. Text too long for a cell ends
         ' in an ellipsis instead of spilling into the next cell.
@@ -820,39 +820,39 @@ Public Class ToonTeam
         ' The logo file is read on every page. Image.FromFile throws if it is missing under
         ' datapad, even when illegaal keeps it from being drawn.
         Dim logo As Image = Image.FromFile(datapad & "/logo.jpg")
-        webcontroller1 = ResizeImage(logo, New Size(60, 60), True)
+        imgcopy = ResizeImage(logo, New Size(60, 60), True)
         logo.Dispose()
-        If Not illegaal Then e.Graphics.DrawImage(webcontroller1, left, x)
-        webcontroller1.Dispose()
+        If Not illegaal Then e.Graphics.DrawImage(imgcopy, left, top)
+        imgcopy.Dispose()
         ' Text starts 80 units right of the margin: 60 for the logo plus a 20-unit gap, so the
         ' header text never overlaps it.
         Dim leftx As Single = left + 80
 
         ' Invoegen van de tekst, met logo gelijk naast het stuk tekst.
         e.Graphics.DrawString(koptekst, New Font("Arial", 11, FontStyle.Bold), _
-        Brushes.Black, leftx, x)
+        Brushes.Black, leftx, top)
 
         ' Header lines step down 25, 25 and 20 units, so the column headers start 70 units below
         ' the top margin.
-        x += 25
+        top += 25
 
         e.Graphics.DrawString(koptekst1, New Font("Arial", 11, FontStyle.Bold), _
-         Brushes.Black, leftx, x)
-        x += 25
+         Brushes.Black, leftx, top)
+        top += 25
 
         e.Graphics.DrawString(algemeen & " Evenement: " & evenement, New Font("Arial", 12, FontStyle.Bold), _
-    Brushes.Black, leftx, x)
-        x += 20
+    Brushes.Black, leftx, top)
+        top += 20
 
         left = e.MarginBounds.Left
         ' Print the column headers.
-        wid = 0
+        rowHeight = 0
         ' Headers are drawn on every page before the rows, so each page repeats them. Widths come
         ' from the screen grid at print time. With all six rounds that is about 59 + 18 x 50 = 959
         ' units, roughly 9.6 inches, which needs the landscape width.
         For Each col As DataGridViewColumn In DataGridViewTeams.Columns
 
-            Dim rect As New RectangleF(left + 0, x + 0, col.Width, 20)
+            Dim rect As New RectangleF(left + 0, top + 0, col.Width, 20)
             ' Draw a rectangle around the cell value.
             e.Graphics.DrawRectangle(Pens.Black, _
                 rect.Left, rect.Top, rect.Width, rect.Height)
@@ -860,12 +860,12 @@ Public Class ToonTeam
                 Brushes.Black, rect, cell_format)
             left += rect.Width
             ' Remember the maximum column header height.
-            wid = Math.Max(wid, rect.Height)
+            rowHeight = Math.Max(rowHeight, rect.Height)
 
         Next col
 
         ' i.plv het kopje.
-        x += wid
+        top += rowHeight
 
         ' Print the current row.
         Do While printregel < grid.RowCount
@@ -876,12 +876,12 @@ Public Class ToonTeam
             ' plv namen van welk team op lijst.
             left = e.MarginBounds.Left
             ' Print the visible columns.
-            wid = 0
+            rowHeight = 0
             For Each cell As DataGridViewCell In row.Cells
 
                 ' Each cell uses its row's real height, so taller rows take more room than the
                 ' 20-unit header.
-                Dim rect As New RectangleF(left + 0, x + 0, cell.Size.Width, cell.Size.Height)
+                Dim rect As New RectangleF(left + 0, top + 0, cell.Size.Width, cell.Size.Height)
                 ' Draw a rectangle around the cell value.
                 e.Graphics.DrawRectangle(Pens.Black, _
                     rect.Left, rect.Top, rect.Width, rect.Height)
@@ -890,19 +890,19 @@ Public Class ToonTeam
                         , cell_format)
                 left += rect.Width
                 ' Remember the maximum column value height .
-                wid = Math.Max(wid, rect.Height)
+                rowHeight = Math.Max(rowHeight, rect.Height)
             Next cell
 
 
             ' i.plv het kopje.
-            x += wid
+            top += rowHeight
 
             ' The counter moves on before the bottom test, so a page break resumes with the next
             ' row. The test uses this row's height to decide whether one more row would cross the
             ' bottom margin.
             printregel += 1
             ' Stop as soon as we are at/near the bottom of the margins.
-            If (x + wid) > e.MarginBounds.Bottom And printregel < grid.RowCount _
+            If (top + rowHeight) > e.MarginBounds.Bottom And printregel < grid.RowCount _
             Then
                 ' HasMorePages makes the framework call this handler again for another page. Exit
                 ' Sub skips the reset below, so printregel carries over to that call.
