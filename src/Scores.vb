@@ -116,7 +116,7 @@ Public Class Scores
                 regelteller = 1
                 ' This is the own points row for the round. startteller - 8 is the team name row,
                 ' so rows 11 and 3 for round 1.
-                startteller = System.Convert.ToSingle((NumericUpDown1.Value * 10) + 1)
+                startteller = NumericUpDown1.Value * 10 + 1
                 ' Stops at the first empty slot of teamlijst.
                 While teamlijst(regelteller, 1) <> Nothing
                     For spelernr = 1 To spelersteller
@@ -137,7 +137,7 @@ Public Class Scores
             Case 21 'ROND 2 Keuze regels zonder scores op team niveau
                 zoekteams()
                 regelteller = 1
-                startteller = System.Convert.ToSingle((NumericUpDown1.Value * 10) + 1)
+                startteller = NumericUpDown1.Value * 10 + 1
                 While teamlijst(regelteller, 1) <> Nothing
                     For spelernr = 1 To spelersteller
                         If hoofdschema(startteller, spelernr) = "0" And hoofdschema(startteller + 1, spelernr) = "0" Then
@@ -170,7 +170,7 @@ Public Class Scores
     Sub zoekteams()
         ReDim teamlijst(spelersteller + 1, 1) 'Array maken gelijk aan hoofdschema X
         Dim teamteller As Single ' start teller voor lijst met teamnamen in teamlijst
-        Dim bestaattozoekbox3 As Boolean
+        Dim toevoegen As Boolean
         Const teamtellerstart = 3 'omdat  teamlijst(1,1) = teamnummer BBBBB Rustspel en teamlijst (2,1) = teamnummer IIIII
         teamteller = teamtellerstart
         Dim regelteller As Single = 1 'start teller voor lijst met teamnamen in teamlijst
@@ -181,27 +181,27 @@ Public Class Scores
 
         ' Ends at the first player column without a team name in row 3.
         While hoofdschema(3, regelteller) <> Nothing
-            bestaattozoekbox3 = True
+            toevoegen = True
             'controleer de teams uit VOORONDERDEEL
             For deelteller = 1 To teamteller
                 If hoofdschema(3, regelteller) = teamlijst(deelteller, 1) Then
-                    bestaattozoekbox3 = False
+                    toevoegen = False
                 End If
             Next
-            If bestaattozoekbox3 = True Then
+            If toevoegen = True Then
                 teamlijst(teamteller, 1) = hoofdschema(3, regelteller) 'In de lijst plaatsen
                 teamteller = teamteller + 1
             End If
 
 
-            bestaattozoekbox3 = True
+            toevoegen = True
             'controleer de teams uit ACHTERONDERDEEL
             For deelteller = 1 To teamteller
                 If hoofdschema(7, regelteller) = teamlijst(deelteller, 1) Then
-                    bestaattozoekbox3 = False
+                    toevoegen = False
                 End If
             Next
-            If bestaattozoekbox3 = True Then
+            If toevoegen = True Then
                 teamlijst(teamteller, 1) = hoofdschema(7, regelteller) 'In de lijst plaatsen
                 teamteller = teamteller + 1
             End If
@@ -805,8 +805,6 @@ Public Class Scores
         Dim te As Single
         Dim nu As Single
         Dim regelnr As Single = NumericUpDown1.Value
-        Dim duurderegels() = New String(6) {}
-        Dim duurderegels1() = New String(6) {}
         ' First row of the round block: round 1 starts at row 3 and round 2 at row 13.
         Dim regelteller As Single = regelnr * 10 - 7
         Dim str1 As Single
