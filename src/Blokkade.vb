@@ -12,23 +12,23 @@ Public Class Blokkade
     Private Sub BevestigInvoer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BevestigInvoer.Click
         Dim tekst As String = "De wedstrijd is "
         If Blok1.Checked = True Then ' De wedstrijd moet geblokkeerd worden. We kijken eerst of de stand nog niet compleet is.
-            Dim oengewoon As Boolean = False
+            Dim onvolledig As Boolean = False
             Dim wed As Single, sp As Integer
             For wed = 1 To deel.wedstrijden
                 For sp = 1 To deel.spelersteller
                     ' Only the own points (row wed * 10 + 1) of each event are checked, and the
                     ' first empty cell is enough to ask for confirmation.
                     If deel.hoofdschema(wed * 10 + 1, sp) = Nothing Then
-                        oengewoon = True
+                        onvolledig = True
                         Exit For
                     End If
                 Next
                 ' Exit For only leaves the inner loop, so the flag is checked again here to stop
                 ' the outer loop too.
-                If oengewoon = True Then Exit For
+                If onvolledig = True Then Exit For
             Next
             Dim reply As Single
-            If oengewoon = True Then
+            If onvolledig = True Then
                 reply = MsgBox("Let op. Niet alle scores zijn ingevuld." & vbCrLf & "Weet u zeker dat u het evenement wilt blokkeren?", MsgBoxStyle.YesNo, "Niet compleet.")
                 If reply = vbYes Then
                     deel.geblokkeerd = True

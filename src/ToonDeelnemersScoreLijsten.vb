@@ -60,10 +60,8 @@ Public Class ToonDeelnemersScoreLijsten
         ' text with an ellipsis. LineAlignment Center puts the text in the vertical middle of the
         ' box.
         Dim MyFormat As New StringFormat(StringFormatFlags.LineLimit)
-        ' curX carries the vertical position and curY the horizontal one, the reverse of what the
-        ' names suggest. Every RectangleF and DrawString below depends on that swap.
-        Dim curX As Single = e.MarginBounds.Top
-        Dim curY As Single = e.MarginBounds.Left
+        Dim curY As Single = e.MarginBounds.Top
+        Dim curX As Single = e.MarginBounds.Left
 
         Dim rowHeight As Single = 0
         ' The logo is read from datapad on every page. A missing logo.jpg makes Image.FromFile
@@ -75,61 +73,61 @@ Public Class ToonDeelnemersScoreLijsten
         ' The logo is left out when illegaal is True. The headings stay 80 units right of the
         ' margin either way.
         If illegaal = False Then
-            e.Graphics.DrawImage(logooutput, CSng(curY), CSng(curX))
+            e.Graphics.DrawImage(logooutput, curX, curY)
         End If
         logooutput.Dispose()
         pageGraphic.Dispose()
-        Dim startx As Single = curY + 80
+        Dim startx As Single = curX + 80
 
         ' Three heading lines at 25, 25 and 20 units apart, so the column headers start 70 units
         ' below the top margin.
-        e.Graphics.DrawString(koptekst, New Font("Arial", 11, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curX)
-        curX += 25
-        e.Graphics.DrawString(koptekst1, New Font("Arial", 11, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curX)
-        curX += 25
-        e.Graphics.DrawString(algemeen + " Evenement: " + evenement, New Font("Arial", 12, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curX)
-        curX += 20
+        e.Graphics.DrawString(koptekst, New Font("Arial", 11, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curY)
+        curY += 25
+        e.Graphics.DrawString(koptekst1, New Font("Arial", 11, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curY)
+        curY += 25
+        e.Graphics.DrawString(algemeen + " Evenement: " + evenement, New Font("Arial", 12, System.Drawing.FontStyle.Bold), Brushes.Black, startx, curY)
+        curY += 20
 
         ' Calc header heights, draw header cells 
-        curY = e.MarginBounds.Left
+        curX = e.MarginBounds.Left
         ' Header cells are a fixed 20 units high and take the grid's column widths. Columns and
         ' cells are both walked in index order, so headers and cell values line up.
         rowHeight = 0
         Dim column As DataGridViewColumn
         For Each column In Me.DataGridView1.Columns
-            Dim r As New RectangleF(curY, curX, column.Width, 20)
+            Dim r As New RectangleF(curX, curY, column.Width, 20)
             e.Graphics.DrawRectangle(Pens.Black, r.Left, r.Top, r.Width, r.Height)
             e.Graphics.DrawString(column.HeaderText, dgv.Font, Brushes.Black, r, MyFormat)
-            curY += r.Width
+            curX += r.Width
             rowHeight = Math.Max(rowHeight, r.Height)
         Next
-        curX += rowHeight
+        curY += rowHeight
         While printregel < dgv.RowCount
 
             With dgv.Rows.Item(printregel)
-                curY = e.MarginBounds.Left
+                curX = e.MarginBounds.Left
                 rowHeight = 0
                 For Each cell As DataGridViewCell In .Cells
                     ' Each cell box takes its size from the grid, which sizes rows and columns to
                     ' their content, so a wide or tall cell on screen is just as wide or tall on
                     ' paper.
-                    Dim r As New RectangleF(curY, curX, cell.Size.Width, cell.Size.Height)
+                    Dim r As New RectangleF(curX, curY, cell.Size.Width, cell.Size.Height)
                     e.Graphics.DrawRectangle(Pens.Black, r.Left, r.Top, r.Width, r.Height)
                     e.Graphics.DrawString(cell.FormattedValue.ToString, dgv.Font, Brushes.Black, r, MyFormat)
-                    curY += r.Width
+                    curX += r.Width
                     rowHeight = Math.Max(rowHeight, r.Height)
 
                 Next
             End With
 
-            curX += rowHeight
+            curY += rowHeight
 
             printregel += 1
             ' The row just printed stands in for the height of the next one. If another row of
             ' that height would cross the bottom margin, the page ends here. printregel already
             ' points at the next row, so the following PrintPage call resumes there and draws the
             ' logo, headings and column headers again.
-            If curX + rowHeight > e.MarginBounds.Bottom And printregel < dgv.RowCount Then
+            If curY + rowHeight > e.MarginBounds.Bottom And printregel < dgv.RowCount Then
                 e.HasMorePages = True
                 Exit Sub
             End If
