@@ -130,9 +130,7 @@ Public Class Teamlijsten
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim teller1 As Integer
         Dim teller2 As Single
-        Dim teller3 As Integer
 
-        teller3 = spelersteller
         DataGridViewDeelnemers.Rows.Clear()
         algemeen = "Overzicht van alle deelnemers."
         ' Same row rule, so all spelersteller players fit.

@@ -26,14 +26,12 @@ Public Class Verloting
         Dim ypos As Single = e.MarginBounds.Top
         Dim xpos As Single = e.MarginBounds.Left
         Dim langte As Single
-        Dim tempsingle As Decimal
         Dim image1 As Image
         Dim teller As Single
-        Dim scale As Single
+        Dim regels As Single
         Dim img As Image
 
         langte = 0
-        tempsingle = 1
         formatstring.LineAlignment = StringAlignment.Center
         formatstring.Trimming = StringTrimming.EllipsisCharacter
 
@@ -66,7 +64,7 @@ Public Class Verloting
         xpos = e.MarginBounds.Left
         langte = 0
         ypos += langte
-        scale = 1
+        regels = 1
         ' A new page goes on at the first winner not yet printed.
         teller = printregel
         ' Each winner line ends with vbCrLf, so the last line is empty and stops the loop.
@@ -78,12 +76,12 @@ Public Class Verloting
             ypos += 25
             printregel = printregel + 1
             teller = teller + 1
-            scale = scale + 1
+            regels = regels + 1
             ' Adding 1000 pushes ypos past the bottom margin, so the check below ends the page
             ' after 50 lines.
-            If scale > 50 Then
+            If regels > 50 Then
                 ypos += 1000
-                scale = 1
+                regels = 1
             End If
             If ypos + langte > e.MarginBounds.Bottom Then
                 e.HasMorePages = True
